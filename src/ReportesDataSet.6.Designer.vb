@@ -1,0 +1,469 @@
+Partial Public Class ReportesDataSet
+    Inherits Global.System.Data.DataSet
+    
+    Partial Public Class MayorPorCuentaIndividualDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Public Event MayorPorCuentaIndividualRowDeleting As MayorPorCuentaIndividualRowChangeEventHandler
+        
+        Public Event MayorPorCuentaIndividualRowDeleted As MayorPorCuentaIndividualRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddMayorPorCuentaIndividualRow(ByVal row As MayorPorCuentaIndividualRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddMayorPorCuentaIndividualRow(ByVal id_op_int As UInteger, ByVal nya As String, ByVal descripcion As String, ByVal debe As Decimal, ByVal haber As Decimal, ByVal saldo As Decimal, ByVal vencimiento As Date) As MayorPorCuentaIndividualRow
+            Dim rowMayorPorCuentaIndividualRow As MayorPorCuentaIndividualRow = CType(Me.NewRow,MayorPorCuentaIndividualRow)
+            Dim columnValuesArray() As Object = New Object() {id_op_int, nya, descripcion, debe, haber, saldo, vencimiento}
+            rowMayorPorCuentaIndividualRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowMayorPorCuentaIndividualRow)
+            Return rowMayorPorCuentaIndividualRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As MayorPorCuentaIndividualDataTable = CType(MyBase.Clone,MayorPorCuentaIndividualDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New MayorPorCuentaIndividualDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnid_op_int = MyBase.Columns("id_op_int")
+            Me.columnnya = MyBase.Columns("nya")
+            Me.columndescripcion = MyBase.Columns("descripcion")
+            Me.columndebe = MyBase.Columns("debe")
+            Me.columnhaber = MyBase.Columns("haber")
+            Me.columnsaldo = MyBase.Columns("saldo")
+            Me.columnvencimiento = MyBase.Columns("vencimiento")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnid_op_int = New Global.System.Data.DataColumn("id_op_int", GetType(UInteger), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnid_op_int)
+            Me.columnnya = New Global.System.Data.DataColumn("nya", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnya)
+            Me.columndescripcion = New Global.System.Data.DataColumn("descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndescripcion)
+            Me.columndebe = New Global.System.Data.DataColumn("debe", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndebe)
+            Me.columnhaber = New Global.System.Data.DataColumn("haber", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnhaber)
+            Me.columnsaldo = New Global.System.Data.DataColumn("saldo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnsaldo)
+            Me.columnvencimiento = New Global.System.Data.DataColumn("vencimiento", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvencimiento)
+            Me.columnnya.MaxLength = 50
+            Me.columndescripcion.MaxLength = 40
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewMayorPorCuentaIndividualRow() As MayorPorCuentaIndividualRow
+            Return CType(Me.NewRow,MayorPorCuentaIndividualRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New MayorPorCuentaIndividualRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(MayorPorCuentaIndividualRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.MayorPorCuentaIndividualRowChangedEvent) Is Nothing) Then
+                RaiseEvent MayorPorCuentaIndividualRowChanged(Me, New MayorPorCuentaIndividualRowChangeEvent(CType(e.Row,MayorPorCuentaIndividualRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.MayorPorCuentaIndividualRowChangingEvent) Is Nothing) Then
+                RaiseEvent MayorPorCuentaIndividualRowChanging(Me, New MayorPorCuentaIndividualRowChangeEvent(CType(e.Row,MayorPorCuentaIndividualRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleted(e)
+            If (Not (Me.MayorPorCuentaIndividualRowDeletedEvent) Is Nothing) Then
+                RaiseEvent MayorPorCuentaIndividualRowDeleted(Me, New MayorPorCuentaIndividualRowChangeEvent(CType(e.Row,MayorPorCuentaIndividualRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowDeleting(e)
+            If (Not (Me.MayorPorCuentaIndividualRowDeletingEvent) Is Nothing) Then
+                RaiseEvent MayorPorCuentaIndividualRowDeleting(Me, New MayorPorCuentaIndividualRowChangeEvent(CType(e.Row,MayorPorCuentaIndividualRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub RemoveMayorPorCuentaIndividualRow(ByVal row As MayorPorCuentaIndividualRow)
+            Me.Rows.Remove(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+            Dim ds As ReportesDataSet = New ReportesDataSet()
+            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
+            any1.MinOccurs = New Decimal(0)
+            any1.MaxOccurs = Decimal.MaxValue
+            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any1)
+            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
+            any2.MinOccurs = New Decimal(1)
+            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
+            sequence.Items.Add(any2)
+            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute1.Name = "namespace"
+            attribute1.FixedValue = ds.Namespace
+            type.Attributes.Add(attribute1)
+            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
+            attribute2.Name = "tableTypeName"
+            attribute2.FixedValue = "MayorPorCuentaIndividualDataTable"
+            type.Attributes.Add(attribute2)
+            type.Particle = sequence
+            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+            If xs.Contains(dsSchema.TargetNamespace) Then
+                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+                Try 
+                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                    dsSchema.Write(s1)
+                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                    Do While schemas.MoveNext
+                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                        s2.SetLength(0)
+                        schema.Write(s2)
+                        If (s1.Length = s2.Length) Then
+                            s1.Position = 0
+                            s2.Position = 0
+                            
+                            Do While ((s1.Position <> s1.Length)  _
+                                        AndAlso (s1.ReadByte = s2.ReadByte))
+                                
+                                
+                            Loop
+                            If (s1.Position = s1.Length) Then
+                                Return type
+                            End If
+                        End If
+                        
+                    Loop
+                Finally
+                    If (Not (s1) Is Nothing) Then
+                        s1.Close
+                    End If
+                    If (Not (s2) Is Nothing) Then
+                        s2.Close
+                    End If
+                End Try
+            End If
+            xs.Add(dsSchema)
+            Return type
+        End Function
+    End Class
+    
+    '''<summary>
+    '''Represents the strongly named DataTable class.
+    '''</summary>
+    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+     Global.System.Serializable(),  _
+     Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
+    Partial Public Class OperacionInternaDataTable
+        Inherits Global.System.Data.DataTable
+        Implements Global.System.Collections.IEnumerable
+        
+        Private columnid_cuentas As Global.System.Data.DataColumn
+        
+        Private columndescripcion As Global.System.Data.DataColumn
+        
+        Private columnnya As Global.System.Data.DataColumn
+        
+        Private columndebe As Global.System.Data.DataColumn
+        
+        Private columnhaber As Global.System.Data.DataColumn
+        
+        Private columnid_op_int As Global.System.Data.DataColumn
+        
+        Private columnvencimiento As Global.System.Data.DataColumn
+        
+        Private columncuota As Global.System.Data.DataColumn
+        
+        Private columnnro_cuotas As Global.System.Data.DataColumn
+        
+        Private columncomprobante As Global.System.Data.DataColumn
+        
+        Private columnproveedor As Global.System.Data.DataColumn
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Sub New()
+            MyBase.New
+            Me.TableName = "OperacionInterna"
+            Me.BeginInit
+            Me.InitClass
+            Me.EndInit
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub New(ByVal table As Global.System.Data.DataTable)
+            MyBase.New
+            Me.TableName = table.TableName
+            If (table.CaseSensitive <> table.DataSet.CaseSensitive) Then
+                Me.CaseSensitive = table.CaseSensitive
+            End If
+            If (table.Locale.ToString <> table.DataSet.Locale.ToString) Then
+                Me.Locale = table.Locale
+            End If
+            If (table.Namespace <> table.DataSet.Namespace) Then
+                Me.Namespace = table.Namespace
+            End If
+            Me.Prefix = table.Prefix
+            Me.MinimumCapacity = table.MinimumCapacity
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+            MyBase.New(info, context)
+            Me.InitVars
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property id_cuentasColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnid_cuentas
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property descripcionColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndescripcion
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property nyaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnya
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property debeColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndebe
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property haberColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnhaber
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property id_op_intColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnid_op_int
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property vencimientoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnvencimiento
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property cuotaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncuota
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property nro_cuotasColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnro_cuotas
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property comprobanteColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columncomprobante
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property proveedorColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnproveedor
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+         Global.System.ComponentModel.Browsable(false)>  _
+        Public ReadOnly Property Count() As Integer
+            Get
+                Return Me.Rows.Count
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Default ReadOnly Property Item(ByVal index As Integer) As OperacionInternaRow
+            Get
+                Return CType(Me.Rows(index),OperacionInternaRow)
+            End Get
+        End Property
+        
+        Public Event OperacionInternaRowChanging As OperacionInternaRowChangeEventHandler
+        
+        Public Event OperacionInternaRowChanged As OperacionInternaRowChangeEventHandler
+        
+        Public Event OperacionInternaRowDeleting As OperacionInternaRowChangeEventHandler
+        
+        Public Event OperacionInternaRowDeleted As OperacionInternaRowChangeEventHandler
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Sub AddOperacionInternaRow(ByVal row As OperacionInternaRow)
+            Me.Rows.Add(row)
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overloads Function AddOperacionInternaRow(ByVal id_cuentas As UInteger, ByVal descripcion As String, ByVal nya As String, ByVal debe As Decimal, ByVal haber As Decimal, ByVal id_op_int As UInteger, ByVal vencimiento As Date, ByVal cuota As UShort, ByVal nro_cuotas As Short, ByVal comprobante As String, ByVal proveedor As Integer) As OperacionInternaRow
+            Dim rowOperacionInternaRow As OperacionInternaRow = CType(Me.NewRow,OperacionInternaRow)
+            Dim columnValuesArray() As Object = New Object() {id_cuentas, descripcion, nya, debe, haber, id_op_int, vencimiento, cuota, nro_cuotas, comprobante, proveedor}
+            rowOperacionInternaRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowOperacionInternaRow)
+            Return rowOperacionInternaRow
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overridable Function GetEnumerator() As Global.System.Collections.IEnumerator Implements Global.System.Collections.IEnumerable.GetEnumerator
+            Return Me.Rows.GetEnumerator
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Overrides Function Clone() As Global.System.Data.DataTable
+            Dim cln As OperacionInternaDataTable = CType(MyBase.Clone,OperacionInternaDataTable)
+            cln.InitVars
+            Return cln
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
+            Return New OperacionInternaDataTable()
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Friend Sub InitVars()
+            Me.columnid_cuentas = MyBase.Columns("id_cuentas")
+            Me.columndescripcion = MyBase.Columns("descripcion")
+            Me.columnnya = MyBase.Columns("nya")
+            Me.columndebe = MyBase.Columns("debe")
+            Me.columnhaber = MyBase.Columns("haber")
+            Me.columnid_op_int = MyBase.Columns("id_op_int")
+            Me.columnvencimiento = MyBase.Columns("vencimiento")
+            Me.columncuota = MyBase.Columns("cuota")
+            Me.columnnro_cuotas = MyBase.Columns("nro_cuotas")
+            Me.columncomprobante = MyBase.Columns("comprobante")
+            Me.columnproveedor = MyBase.Columns("proveedor")
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Private Sub InitClass()
+            Me.columnid_cuentas = New Global.System.Data.DataColumn("id_cuentas", GetType(UInteger), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnid_cuentas)
+            Me.columndescripcion = New Global.System.Data.DataColumn("descripcion", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndescripcion)
+            Me.columnnya = New Global.System.Data.DataColumn("nya", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnya)
+            Me.columndebe = New Global.System.Data.DataColumn("debe", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columndebe)
+            Me.columnhaber = New Global.System.Data.DataColumn("haber", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnhaber)
+            Me.columnid_op_int = New Global.System.Data.DataColumn("id_op_int", GetType(UInteger), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnid_op_int)
+            Me.columnvencimiento = New Global.System.Data.DataColumn("vencimiento", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnvencimiento)
+            Me.columncuota = New Global.System.Data.DataColumn("cuota", GetType(UShort), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncuota)
+            Me.columnnro_cuotas = New Global.System.Data.DataColumn("nro_cuotas", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnnro_cuotas)
+            Me.columncomprobante = New Global.System.Data.DataColumn("comprobante", GetType(String), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columncomprobante)
+            Me.columnproveedor = New Global.System.Data.DataColumn("proveedor", GetType(Integer), Nothing, Global.System.Data.MappingType.Element)
+            MyBase.Columns.Add(Me.columnproveedor)
+            Me.columnid_cuentas.AllowDBNull = false
+            Me.columndescripcion.AllowDBNull = false
+            Me.columndescripcion.MaxLength = 40
+            Me.columnnya.MaxLength = 50
+            Me.columnid_op_int.AllowDBNull = false
+            Me.columnvencimiento.AllowDBNull = false
+            Me.columncuota.AllowDBNull = false
+            Me.columncomprobante.MaxLength = 40
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function NewOperacionInternaRow() As OperacionInternaRow
+            Return CType(Me.NewRow,OperacionInternaRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
+            Return New OperacionInternaRow(builder)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Function GetRowType() As Global.System.Type
+            Return GetType(OperacionInternaRow)
+        End Function
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanged(e)
+            If (Not (Me.OperacionInternaRowChangedEvent) Is Nothing) Then
+                RaiseEvent OperacionInternaRowChanged(Me, New OperacionInternaRowChangeEvent(CType(e.Row,OperacionInternaRow), e.Action))
+            End If
+        End Sub
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
+            MyBase.OnRowChanging(e)
+            If (Not (Me.OperacionInternaRowChangingEvent) Is Nothing) Then
+                RaiseEvent OperacionInternaRowChanging(Me, New OperacionInternaRowChangeEvent(CType(e.Row,OperacionInternaRow), e.Action))
+            End If
+        End Sub
+        
+    End Class
+    
+End Class
