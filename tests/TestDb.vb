@@ -1,0 +1,26 @@
+' Plain parameterised SQL for the tests' own rows, on the connection that the library's setting gives.
+Friend Module TestDb
+    Friend ReadOnly ConnectionString As String = New modDataSet.comprobantesDsTableAdapters.comprobantes_situTableAdapter().Connection.ConnectionString
+
+    Private ReadOnly Rnd As New Random()
+
+    ' A key of the test's own, far from any real row's.
+    Friend Function NewKey() As Integer
+        SyncLock Rnd
+            Return Rnd.Next(1000000, 2000000000)
+        End SyncLock
+    End Function
+
+    ' Runs sql with ?p0, ?p1... bound to values; returns the first column of the first row (or Nothing).
+    Friend Function Exec(sql As String, ParamArray values() As Object) As Object
+        Using c As New MySqlConnection(ConnectionString)
+            c.Open()
+            Using cmd As New MySqlCommand(sql, c)
+                For i = 0 To values.Length - 1
+                    cmd.Parameters.AddWithValue("?p" & i, values(i))
+                Next
+                Return cmd.ExecuteScalar()
+            End Using
+        End Using
+    End Function
+End Module
