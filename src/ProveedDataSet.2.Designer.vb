@@ -67,7 +67,7 @@ Partial Public Class ProveedDataSet
         Me.Relations.Add(Me.relationrpt_remito_rpt_remito_linea)
         Me.relationrubros_productos = New Global.System.Data.DataRelation("rubros_productos", New Global.System.Data.DataColumn() {Me.tablerubros.codigoColumn}, New Global.System.Data.DataColumn() {Me.tableproductos.codigoColumn}, false)
         Me.Relations.Add(Me.relationrubros_productos)
-        Me.relationremito_remito_linea = New Global.System.Data.DataRelation("remito_remito_linea", New Global.System.Data.DataColumn() {Me.tableremito.id_remitoColumn}, New Global.System.Data.DataColumn() {Me.tableremito_linea.id_lineaColumn}, false)
+        Me.relationremito_remito_linea = New Global.System.Data.DataRelation("remito_remito_linea", New Global.System.Data.DataColumn() {Me.tableremito.id_remitoColumn}, New Global.System.Data.DataColumn() {Me.tableremito_linea.id_remitoColumn}, false)
         Me.Relations.Add(Me.relationremito_remito_linea)
         Me.relationsucursales_depositos = New Global.System.Data.DataRelation("sucursales_depositos", New Global.System.Data.DataColumn() {Me.tablesucursales.id_sucColumn}, New Global.System.Data.DataColumn() {Me.tabledepositos.id_sucColumn}, false)
         Me.Relations.Add(Me.relationsucursales_depositos)

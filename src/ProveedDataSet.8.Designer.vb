@@ -430,7 +430,7 @@ Partial Public Class ProveedDataSet
             Dim rowremito_lineaRow As remito_lineaRow = CType(Me.NewRow,remito_lineaRow)
             Dim columnValuesArray() As Object = New Object() {Nothing, id_remito, descripcion, id}
             If (Not (parentremitoRowByremito_remito_linea) Is Nothing) Then
-                columnValuesArray(0) = parentremitoRowByremito_remito_linea(0)
+                columnValuesArray(1) = parentremitoRowByremito_remito_linea(0)
             End If
             rowremito_lineaRow.ItemArray = columnValuesArray
             Me.Rows.Add(rowremito_lineaRow)

@@ -27,6 +27,7 @@ Partial Public Class ProveedDataSet
             Me.columnid = New Global.System.Data.DataColumn("id", GetType(UInteger), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnid)
             Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_linea, Me.columnid_remito}, true))
+            Me.columnid_linea.AutoIncrement = true
             Me.columnid_linea.AllowDBNull = false
             Me.columnid_remito.AllowDBNull = false
             Me.columndescripcion.MaxLength = 60

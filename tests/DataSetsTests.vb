@@ -54,7 +54,47 @@ Public Class DataSetsTests
         Dim back = CType(Activator.CreateInstance(dsType), System.Data.DataSet)
         back.ReadXml(ms)
         AssertSame(ds, back)
-        Assert.NotEmpty(dsType.GetMethod("GetTypedDataSetSchema").Invoke(Nothing, {New Xml.Schema.XmlSchemaSet()}).ToString())
+        ' XmlSerializer asks GetTypedDataSetSchema for the type and reads back through ReadXmlSerializable.
+        Dim xs As New Xml.Serialization.XmlSerializer(dsType)
+        ms = New IO.MemoryStream()
+        xs.Serialize(ms, ds)
+        ms.Position = 0
+        AssertSame(ds, CType(xs.Deserialize(ms), System.Data.DataSet))
+        ' The serialisation constructor, fed by the base GetObjectData without a formatter.
+        Dim info As New Runtime.Serialization.SerializationInfo(dsType, New Runtime.Serialization.FormatterConverter())
+        ds.GetObjectData(info, Nothing)
+        AssertSame(ds, CType(Activator.CreateInstance(dsType, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {info, Nothing}, Nothing), System.Data.DataSet))
+    End Sub
+
+    ' variosDS ties a comment to its ticket by id_ticket alone: no DataRelation, so a comment may name a ticket that is not there.
+    <Fact>
+    Public Sub VariosDS_TicketComments_BothWays()
+        Dim ds As New variosDS()
+        Dim t1 = ds.ticket.AddticketRow(1, "Impresora", #2026-02-01#, "No imprime", "A", 3)
+        ds.ticket.AddticketRow(2, "Red", #2026-02-02#, "Sin red", "A", 4)
+        ds.ticket_coment.Addticket_comentRow(10, #2026-02-03#, "Revisada", 5, 1)
+        ds.ticket_coment.Addticket_comentRow(11, #2026-02-04#, "Otra", 6, 2)
+        ds.ticket_coment.Addticket_comentRow(12, #2026-02-05#, "Cerrada", 5, 1)
+        Dim orphan = ds.ticket_coment.Addticket_comentRow(13, #2026-02-06#, "Sin ticket", 5, 99)
+
+        Dim comments = ds.ticket_coment.Cast(Of variosDS.ticket_comentRow)().Where(Function(c) c.id_ticket = t1.id_ticket).ToList()
+        Assert.Equal({10UI, 12UI}, comments.Select(Function(c) c.id_coment))
+        Assert.All(comments, Sub(c) Assert.Same(t1, ds.ticket.FindByid_ticket(c.id_ticket)))
+        Assert.Null(ds.ticket.FindByid_ticket(orphan.id_ticket))
+        Assert.Throws(Of System.Data.ConstraintException)(Sub() ds.ticket_coment.Addticket_comentRow(10, #2026-02-07#, "Repetida", 5, 2))
+    End Sub
+
+    ' A remito's lines are those carrying its id_remito, and one remito holds several lines.
+    <Fact>
+    Public Sub ProveedDataSet_RemitoLines_ByRemito()
+        Dim ds As New ProveedDataSet()
+        Dim remito = ds.remito.AddremitoRow(7, "0001-7", #2026-03-01#, 0, 1, 2)
+        Dim l1 = ds.remito_linea.Addremito_lineaRow(remito, 7, "Resma", 11)
+        Dim l2 = ds.remito_linea.Addremito_lineaRow(remito, 7, "Toner", 12)
+
+        Assert.Equal({l1, l2}, remito.Getremito_lineaRows())
+        Assert.All({l1, l2}, Sub(l) Assert.Equal(7UI, l.id_remito))
+        Assert.Same(remito, l2.remitoRow)
     End Sub
 
     ' Same type, same rows, and every typed table property bound to the table of that name.
