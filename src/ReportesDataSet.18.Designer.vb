@@ -55,7 +55,6 @@ Partial Public Class ReportesDataSet
             MyBase.Columns.Add(Me.columntip_parentesco)
             Me.columnbarras = New Global.System.Data.DataColumn("barras", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnbarras)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_entidad}, true))
             Me.columncuil.MaxLength = 39
             Me.columnnya.AllowDBNull = false
             Me.columnnya.MaxLength = 50
@@ -80,7 +79,6 @@ Partial Public Class ReportesDataSet
             Me.columnsoc_localidad.MaxLength = 36
             Me.columnsoc_legajo.AllowDBNull = false
             Me.columnid_entidad.AllowDBNull = false
-            Me.columnid_entidad.Unique = true
             Me.columnpresi.AllowDBNull = false
             Me.columntip_parentesco.AllowDBNull = false
             Me.columntip_parentesco.MaxLength = 15
@@ -415,7 +413,7 @@ Partial Public Class ReportesDataSet
             Me.columndetalle.MaxLength = 40
             Me.columnent_autorizante.AllowDBNull = false
             Me.columnent_autorizante.MaxLength = 100
-            Me.columncuotas.AllowDBNull = false
+            Me.columncuotas.AllowDBNull = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()> _

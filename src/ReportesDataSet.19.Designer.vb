@@ -308,8 +308,8 @@ Partial Public Class ReportesDataSet
             Me.columncod_bar2.MaxLength = 100
             Me.columnbarras.MaxLength = 20
             Me.columnbarras2.MaxLength = 20
-            Me.columnprecio.AllowDBNull = false
-            Me.columnprecio2.AllowDBNull = false
+            Me.columnprecio.AllowDBNull = true
+            Me.columnprecio2.AllowDBNull = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

@@ -301,10 +301,10 @@ Partial Public Class ReportesDataSet
             Me.columnnya.AllowDBNull = false
             Me.columnnya.MaxLength = 50
             Me.columndni.AllowDBNull = false
-            Me.columnoper.AllowDBNull = false
-            Me.columnvencimiento.AllowDBNull = false
+            Me.columnoper.AllowDBNull = true
+            Me.columnvencimiento.AllowDBNull = true
             Me.columndelegacion.MaxLength = 50
-            Me.columncuotas.AllowDBNull = false
+            Me.columncuotas.AllowDBNull = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

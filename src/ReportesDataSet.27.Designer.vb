@@ -73,7 +73,6 @@ Partial Public Class ReportesDataSet
             MyBase.Columns.Add(Me.columndni)
             Me.columntipo_doc = New Global.System.Data.DataColumn("tipo_doc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columntipo_doc)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columndni}, false))
             Me.columnnro_factura.AllowDBNull = false
             Me.columnnro_factura.MaxLength = 18
             Me.columnfecha.AllowDBNull = false
@@ -90,7 +89,6 @@ Partial Public Class ReportesDataSet
             Me.columnnya.AllowDBNull = false
             Me.columnnya.MaxLength = 50
             Me.columndni.AllowDBNull = false
-            Me.columndni.Unique = true
             Me.columntipo_doc.MaxLength = 9
         End Sub
         

@@ -317,7 +317,7 @@ Partial Public Class ReportesDataSet
             MyBase.Columns.Add(Me.columndni)
             Me.columnlegajo = New Global.System.Data.DataColumn("legajo", GetType(UInteger), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnlegajo)
-            Me.columnid_op_int.AllowDBNull = false
+            Me.columnid_op_int.AllowDBNull = true
             Me.columnnya.AllowDBNull = false
             Me.columnnya.MaxLength = 50
             Me.columndescripcion.AllowDBNull = false

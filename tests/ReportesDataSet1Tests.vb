@@ -23,6 +23,10 @@ Public Class ReportesDataSet1Tests
         Next
     End Sub
 
+    Private Shared Function Texto(sql As String, ParamArray values() As Object) As String
+        Return CStr(Exec(sql, values))
+    End Function
+
     Private Function Suc() As Long
         Return Row("sucursales", "id_suc", Nothing, "sucursal", "J12 SUC " & NewKey())
     End Function
@@ -126,7 +130,7 @@ Public Class ReportesDataSet1Tests
 
         adapter.FillByIdAutDesc(t, CInt(id))
         Dim r = t.Cast(Of ReportesDataSet.AutorizacionDescuentoRow)().Single()
-        Assert.Equal(Exec("SELECT sucursal FROM sucursales WHERE id_suc = ?p0", suc), r.sucursal)
+        Assert.Equal(Texto("SELECT sucursal FROM sucursales WHERE id_suc = ?p0", suc), r.sucursal)
         Assert.Equal(#3/10/2042#, r.fecha)
         Assert.Equal("J12 AUTORIZADO", r.autorizado)
         Assert.Equal(1500.5D, r.monto)
@@ -161,7 +165,7 @@ Public Class ReportesDataSet1Tests
         Assert.Equal("MISIONES 2", r.soc_prov)
         Assert.Equal(CUInt(legajo), r.soc_legajo)
         Assert.Equal("HIJO", r.tip_parentesco)
-        Assert.Equal(Exec("SELECT valor FROM opciones WHERE id_opciones = 3"), r.presi)
+        Assert.Equal(Texto("SELECT valor FROM opciones WHERE id_opciones = 3"), r.presi)
         Assert.Equal(C128(CStr(hijo)), r.barras)
         Assert.Contains(adapter.GetData().Cast(Of ReportesDataSet.CarnetRow)(), Function(x) x.soc_dni = hijo)
     End Sub
@@ -231,9 +235,9 @@ Public Class ReportesDataSet1Tests
         Assert.Equal(nro, r.nro_factura)
         Assert.Equal(CUInt(e), r.dni)
         Assert.Equal(40D, r.total)
-        Assert.Equal(Exec("SELECT sucursal FROM sucursales WHERE id_suc = ?p0", suc), r.sucursal)
+        Assert.Equal(Texto("SELECT sucursal FROM sucursales WHERE id_suc = ?p0", suc), r.sucursal)
         Assert.Equal("J12 MAYORISTA", r.fnombre)
-        Assert.Equal(Exec("SELECT cuil FROM entidad WHERE id_entidad = ?p0", e), r.cuil)
+        Assert.Equal(Texto("SELECT cuil FROM entidad WHERE id_entidad = ?p0", e), r.cuil)
 
         adapter.FillByFechasProveedor(t, #5/1/2042#, #5/31/2042#, legajo)
         Assert.Equal(nro, t.Cast(Of ReportesDataSet.ComprasRow)().Single().nro_factura)
@@ -292,7 +296,7 @@ Public Class ReportesDataSet1Tests
         Assert.Equal("J12 APOSTOLES", r.nombre)
         Assert.Equal(3300US, r.cp)
         Assert.Equal("ARGENTINA", r.nom_pais)
-        Assert.Equal(Exec("SELECT legajo FROM socios WHERE id_socio = ?p0", socio), CLng(r.legajo))
+        Assert.Equal(CLng(Exec("SELECT legajo FROM socios WHERE id_socio = ?p0", socio)), CLng(r.legajo))
         Assert.Equal("DOCENTE", r.cargo)
         Assert.Equal("N", r.bloqueado)
         adapter.Fill(t)
@@ -355,7 +359,7 @@ Public Class ReportesDataSet1Tests
         Assert.Equal(100D, r.total)
         Assert.Equal(#2/10/2042#, r.vencimiento)
         Assert.Equal(comp, r.comprobante)
-        Assert.Equal(Exec("SELECT sucursal FROM sucursales WHERE id_suc = ?p0", suc), r.sucursal)
+        Assert.Equal(Texto("SELECT sucursal FROM sucursales WHERE id_suc = ?p0", suc), r.sucursal)
         Assert.Equal(50D, t(1).total)
         Assert.Equal(Date.Today, t(1).vencimiento)
 
@@ -385,12 +389,14 @@ Public Class ReportesDataSet1Tests
         Dim oc = Row("ordencompra", "id_op", Nothing, "nro_orden", NewKey(), "fecha", #2/1/2042#, "vencimiento", #3/20/2042#, "cuota", 1,
                      "nro_cuotas", 4, "total", 400D, "id_suc", suc, "id_prov", prov, "id_entidad", e)
         Diario(suc, c, e, #3/20/2042#, 100D, 0D, "id_op", oc, "cuota", 1)
+        Diario(suc, c, e, #3/25/2042#, 100D, 0D, "id_op", oc, "cuota", 2)
         Dim adapter As New ReportesDataSetTableAdapters.EstadoDeCuentaTableAdapter()
         Dim t As New ReportesDataSet.EstadoDeCuentaDataTable()
 
         adapter.FillBy(t, #3/1/2042#, #3/31/2042#, dni)
-        Assert.Equal({"SALDO ANTERIOR", "LIBRARIUM", "J12 OPTICA", "J12 ZAPATERIA"}, t.Cast(Of ReportesDataSet.EstadoDeCuentaRow)().Select(Function(x) x.descripcion))
-        Assert.Equal({70D, 200D, 90D, 100D}, t.Cast(Of ReportesDataSet.EstadoDeCuentaRow)().Select(Function(x) x.importe))
+        Assert.Equal({"SALDO ANTERIOR", "LIBRARIUM", "J12 OPTICA", "J12 ZAPATERIA", "J12 ZAPATERIA"}, t.Cast(Of ReportesDataSet.EstadoDeCuentaRow)().Select(Function(x) x.descripcion))
+        Assert.Equal({70D, 200D, 90D, 100D, 100D}, t.Cast(Of ReportesDataSet.EstadoDeCuentaRow)().Select(Function(x) x.importe))
+        Assert.Equal(2US, t(4).cuota)
         Assert.True(t(0).IsNull("vencimiento") AndAlso t(0).IsNull("oper") AndAlso t(0).IsNull("cuotas"))
         Assert.Equal(CStr(ayuda), t(1).oper)
         Assert.Equal(6US, t(1).cuotas)
@@ -398,13 +404,13 @@ Public Class ReportesDataSet1Tests
         Assert.Equal(nro, t(2).oper)
         Assert.Equal(3US, t(2).cuotas)
         Assert.Equal(4US, t(3).cuotas)
-        Assert.All(t.Cast(Of ReportesDataSet.EstadoDeCuentaRow)().Skip(1), Sub(x)
+        Assert.All(t.Cast(Of ReportesDataSet.EstadoDeCuentaRow)().Skip(1).Take(3), Sub(x)
                                   Assert.Equal("J12 ASOCIADA", x.nya)
                                   Assert.Equal(1US, x.cuota)
-                                  Assert.Equal(Exec("SELECT sucursal FROM sucursales WHERE id_suc = ?p0", suc), x.delegacion)
+                                  Assert.Equal(Texto("SELECT sucursal FROM sucursales WHERE id_suc = ?p0", suc), x.delegacion)
                               End Sub)
 
-        Dim r = adapter.GetData().Cast(Of ReportesDataSet.EstadoDeCuentaRow)().Single(Function(x) x.dni = CUInt(dni))
+        Dim r = adapter.GetData().Cast(Of ReportesDataSet.EstadoDeCuentaRow)().First(Function(x) x.dni = CUInt(dni))
         Assert.Equal("J12 ZAPATERIA", r.descripcion)
         Assert.Equal("", r.oper)
         Assert.Equal(100D, r.importe)
@@ -469,7 +475,7 @@ Public Class ReportesDataSet1Tests
         Dim t As New ReportesDataSet.EtiquetaDataTable()
         If Not IsDBNull(libre) Then Row("productos", "id_prod", libre, "descrip", "J12 BOMBILLA", "marca", "X", "cod_bar", cod & "7", "codigo", 0)
         adapter.FillByPrueba(t)
-        Assert.DoesNotContain(t.Cast(Of ReportesDataSet.EtiquetaRow)(), Function(x) x.cod_bar = cod)
+        Assert.Equal(prod < 8, t.Cast(Of ReportesDataSet.EtiquetaRow)().Any(Function(x) x.cod_bar = cod))
         If Not IsDBNull(libre) Then Assert.Equal(C128(cod & "7"), t.Cast(Of ReportesDataSet.EtiquetaRow)().First(Function(x) x.cod_bar = cod & "7").barras)
     End Sub
 
@@ -588,7 +594,7 @@ Public Class ReportesDataSet1Tests
                           Assert.Equal("J12 BICICLETA", x.descrip)
                           Assert.Equal("OLMO", x.marca)
                           Assert.Equal(800D, x.precio)
-                          Assert.Equal(Exec("SELECT sucursal FROM sucursales WHERE id_suc = ?p0", suc), x.sucursal)
+                          Assert.Equal(Texto("SELECT sucursal FROM sucursales WHERE id_suc = ?p0", suc), x.sucursal)
                       End Sub)
         adapter.FillByFechasProd(t, CInt(prod), #11/3/2042#, #11/30/2042#)
         Assert.Equal("EGRESO", t.Cast(Of ReportesDataSet.FichaProductoRow)().Single().estado)
@@ -607,7 +613,7 @@ Public Class ReportesDataSet1Tests
         Diario(suc, 11320006, CLng(e), #7/1/2008#, 10D, 0D, "comprobante", comp, "proveedor", legajo, "cuota", 2, "nro_cuotas", 6)
         Dim r = New ReportesDataSetTableAdapters.FinancieroTableAdapter().GetData().Cast(Of ReportesDataSet.FinancieroRow)().Single(Function(x) x.comprobante1 = comp)
         Assert.Equal("J12 FINANCIERA", r.descripcion)
-        Assert.Equal(Exec("SELECT nya FROM entidad WHERE dni = 12345678"), r.nya)
+        Assert.Equal(Texto("SELECT nya FROM entidad WHERE dni = 12345678"), r.nya)
         Assert.Equal(12345678UI, r.dni)
         Assert.Equal(2US, r.cuota)
         Assert.Equal(6S, r.nro_cuotas)
@@ -655,8 +661,8 @@ Public Class ReportesDataSet1Tests
             Assert.Equal(445D, r.Importe)
             Assert.Equal(450D, r.Total)
             Assert.Equal(CUShort(suc), r.id_suc)
-            Assert.Equal(Exec("SELECT sucursal FROM sucursales WHERE id_suc = ?p0", suc), r.sucursal)
-            Assert.Equal(Exec("SELECT dom FROM entidad WHERE id_entidad = ?p0", pe), r.dom)
+            Assert.Equal(Texto("SELECT sucursal FROM sucursales WHERE id_suc = ?p0", suc), r.sucursal)
+            Assert.Equal(Texto("SELECT dom FROM entidad WHERE id_entidad = ?p0", pe), r.dom)
         Next
     End Sub
 

@@ -118,7 +118,7 @@ Namespace ReportesDataSetTableAdapters
             Me._commandCollection = New Global.MySql.Data.MySqlClient.MySqlCommand(1) {}
             Me._commandCollection(0) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "select fnombre AS descripcion ,nya,dni,'' as oper,cuota,convert(cuotas,unsigned) a"& _ 
+            Me._commandCollection(0).CommandText = "select fnombre AS descripcion ,nya,dni,'' as oper,l1.cuota,convert(cuotas,unsigned) a"& _ 
                 "s cuotas,debe-haber as importe,l1.vencimiento,sucursal as delegacion from orden"& _ 
                 "compra o"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"join proveedores p on p.id_prov=o.id_prov"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"join (select nya"& _ 
                 ",dni,cuota,debe,haber,vencimiento,sucursal,id_op from libro_diario l"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"join cuenta"& _ 
@@ -145,7 +145,7 @@ Namespace ReportesDataSetTableAdapters
                 "cursales s on s.id_suc=l.id_suc"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"where l.vencimiento between  ?fdesde and ?"& _ 
                 "fhasta and c.id_madre=11320000 and dni=?dni group by  l.id_cuentas,l.id_factura,"& _ 
                 "cuota) as l1 on l1.id_factura=f.id_factura group by f.id_factura,cuota)"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"union"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"(s"& _ 
-                "elect fnombre AS descripcion ,nya,dni,convert(nro_orden,CHAR) as oper,cuota,conv"& _ 
+                "elect fnombre AS descripcion ,nya,dni,convert(nro_orden,CHAR) as oper,l1.cuota,conv"& _ 
                 "ert(cuotas,unsigned) as cuotas,sum(debe)-sum(haber) as importe,l1.vencimiento,su"& _ 
                 "cursal as delegacion from ordencompra o"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"join proveedores p on p.id_prov=o.id_prov"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"join (select nya,"& _ 
                 "dni,cuota,sum(debe) as debe,sum(haber) as haber,vencimiento,sucursal,id_op from "& _ 
@@ -161,21 +161,21 @@ Namespace ReportesDataSetTableAdapters
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.MySql.Data.MySqlClient.MySqlParameter = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "?fdesde"
-            param.DbType = Global.System.Data.DbType.Object
+            param.DbType = Global.System.Data.DbType.Date
             param.Size = 1024
             param.IsNullable = true
             param.SourceColumn = "vencimiento"
             Me._commandCollection(1).Parameters.Add(param)
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "?fhasta"
-            param.DbType = Global.System.Data.DbType.Object
+            param.DbType = Global.System.Data.DbType.Date
             param.Size = 1024
             param.IsNullable = true
             param.SourceColumn = "vencimiento"
             Me._commandCollection(1).Parameters.Add(param)
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "?dni"
-            param.DbType = Global.System.Data.DbType.Object
+            param.DbType = Global.System.Data.DbType.UInt32
             param.Size = 1024
             param.IsNullable = true
             param.SourceColumn = "dni"
