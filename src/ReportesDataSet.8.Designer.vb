@@ -316,13 +316,13 @@ Partial Public Class ReportesDataSet
             Me.columnnombre.MaxLength = 36
             Me.columnnom_pais.MaxLength = 20
             Me.columndescripcion.AllowDBNull = false
-            Me.columndescripcion.MaxLength = 26
+            Me.columndescripcion.MaxLength = 40
             Me.columnlegajo.AllowDBNull = false
             Me.columncargo.MaxLength = 60
             Me.columncaja_aho.MaxLength = 100
             Me.columnbloqueado.AllowDBNull = false
             Me.columnbloqueado.MaxLength = 3
-            Me.columndescripcion1.MaxLength = 26
+            Me.columndescripcion1.MaxLength = 60
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
