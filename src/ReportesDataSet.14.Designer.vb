@@ -67,7 +67,7 @@ Partial Public Class ReportesDataSet
             Me.columnid_turnos.Unique = true
             Me.columnfecha_entrada.AllowDBNull = false
             Me.columncomprobante.MaxLength = 20
-            Me.columnimporte.AllowDBNull = false
+            Me.columnimporte.AllowDBNull = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _

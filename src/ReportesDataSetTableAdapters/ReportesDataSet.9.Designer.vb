@@ -180,7 +180,7 @@ Namespace ReportesDataSetTableAdapters
             Me._commandCollection(3) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(3).Connection = Me.Connection
             Me._commandCollection(3).CommandText = "select ifnull((sum(debe)-sum(haber)),0) as saldo from libro_diario where (id_cuent"& _ 
-                "as = 11110000 and fecha<=?fdesde) AND (id_suc=?sucursal) "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&" "
+                "as = 11110000 and fecha<?fdesde) AND (id_suc=?sucursal) "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&" "
             Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "?fdesde"
