@@ -425,7 +425,7 @@ Partial Public Class Reportes2DataSet
             Me.columntotal.AllowDBNull = false
             Me.columnvencimiento.AllowDBNull = false
             Me.columnsucursal.AllowDBNull = false
-            Me.columnsucursal.MaxLength = 5
+            Me.columnsucursal.MaxLength = 8
             Me.columnproveedor.AllowDBNull = false
             Me.columnproveedor.MaxLength = 5
         End Sub
