@@ -20,6 +20,8 @@ Public Class variosDS
     
     Private tableticket_users As ticket_usersDataTable
     
+    Private relationticket_ticket_coment As Global.System.Data.DataRelation
+    
     Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -265,6 +267,7 @@ Public Class variosDS
                 Me.tableticket_users.InitVars
             End If
         End If
+        Me.relationticket_ticket_coment = Me.Relations("ticket_ticket_coment")
     End Sub
     
     <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
@@ -284,6 +287,8 @@ Public Class variosDS
         MyBase.Tables.Add(Me.tableticket_coment)
         Me.tableticket_users = New ticket_usersDataTable()
         MyBase.Tables.Add(Me.tableticket_users)
+        Me.relationticket_ticket_coment = New Global.System.Data.DataRelation("ticket_ticket_coment", New Global.System.Data.DataColumn() {Me.tableticket.id_ticketColumn}, New Global.System.Data.DataColumn() {Me.tableticket_coment.id_ticketColumn}, false)
+        Me.Relations.Add(Me.relationticket_ticket_coment)
     End Sub
     
     ''' <summary>
@@ -933,9 +938,9 @@ Public Class variosDS
             Me.columntexto.AllowDBNull = false
             Me.columntexto.MaxLength = 65535
             Me.columnid_usuario.AllowDBNull = false
-            ' No relation ties this column to the ticket table. A comment can therefore carry an
-            ' id_ticket that no ticket row has, and deleting a ticket leaves its comments in
-            ' place.
+            ' The relation ticket_ticket_coment ties this column to the ticket table. It sets no
+            ' constraint: a comment can carry an id_ticket that no ticket row has, and deleting a
+            ' ticket leaves its comments in place.
             Me.columnid_ticket.AllowDBNull = false
         End Sub
         
@@ -1393,6 +1398,15 @@ Public Class variosDS
                 Me(Me.tableticket.id_usuarioColumn) = value
             End Set
         End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Function Getticket_comentRows() As ticket_comentRow()
+            If (Me.Table.ChildRelations("ticket_ticket_coment") Is Nothing) Then
+                Return New ticket_comentRow(-1) {}
+            Else
+                Return CType(MyBase.GetChildRows(Me.Table.ChildRelations("ticket_ticket_coment")),ticket_comentRow())
+            End If
+        End Function
     End Class
     
     '''<summary>
@@ -1458,6 +1472,16 @@ Public Class variosDS
             End Get
             Set
                 Me(Me.tableticket_coment.id_ticketColumn) = value
+            End Set
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public Property ticketRow() As ticketRow
+            Get
+                Return CType(Me.GetParentRow(Me.Table.ParentRelations("ticket_ticket_coment")),ticketRow)
+            End Get
+            Set
+                Me.SetParentRow(value, Me.Table.ParentRelations("ticket_ticket_coment"))
             End Set
         End Property
     End Class

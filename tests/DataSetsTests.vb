@@ -66,7 +66,7 @@ Public Class DataSetsTests
         AssertSame(ds, CType(Activator.CreateInstance(dsType, Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance, Nothing, {info, Nothing}, Nothing), System.Data.DataSet))
     End Sub
 
-    ' variosDS ties a comment to its ticket by id_ticket alone: no DataRelation, so a comment may name a ticket that is not there.
+    ' variosDS's relation ticket_ticket_coment: a ticket's comments, each comment's ticket; it sets no constraint, so a comment may name a ticket that is not there.
     <Fact>
     Public Sub VariosDS_TicketComments_BothWays()
         Dim ds As New variosDS()
@@ -77,10 +77,10 @@ Public Class DataSetsTests
         ds.ticket_coment.Addticket_comentRow(12, #2026-02-05#, "Cerrada", 5, 1)
         Dim orphan = ds.ticket_coment.Addticket_comentRow(13, #2026-02-06#, "Sin ticket", 5, 99)
 
-        Dim comments = ds.ticket_coment.Cast(Of variosDS.ticket_comentRow)().Where(Function(c) c.id_ticket = t1.id_ticket).ToList()
+        Dim comments = t1.Getticket_comentRows()
         Assert.Equal({10UI, 12UI}, comments.Select(Function(c) c.id_coment))
-        Assert.All(comments, Sub(c) Assert.Same(t1, ds.ticket.FindByid_ticket(c.id_ticket)))
-        Assert.Null(ds.ticket.FindByid_ticket(orphan.id_ticket))
+        Assert.All(comments, Sub(c) Assert.Same(t1, c.ticketRow))
+        Assert.Null(orphan.ticketRow)
         Assert.Throws(Of System.Data.ConstraintException)(Sub() ds.ticket_coment.Addticket_comentRow(10, #2026-02-07#, "Repetida", 5, 2))
     End Sub
 
