@@ -29,6 +29,11 @@ Public Class PersonasDSTests
         Return Put("entidad", "id_entidad", "cuil, nya, sexo, dom, dni, tipo_doc, id_localidad", "20-" & dni & "-1", nya, "Femenino", "Calle 1", dni, "DNI", loc)
     End Function
 
+    ' A DNI of the test's own: eight digits, as a CUIL holds it.
+    Private Shared Function NewDni() As UInteger
+        Return CUInt(10000000 + NewKey() Mod 90000000)
+    End Function
+
     Private Shared Function Tag() As String
         Return "j9" & NewKey()
     End Function
@@ -36,7 +41,7 @@ Public Class PersonasDSTests
     <Fact>
     Public Sub Entidad_InsertFillScalarsUpdateDelete()
         Dim adapter As New PersonasDSTableAdapters.entidadTableAdapter()
-        Dim loc = Town(), dni = CUInt(NewKey()), nya = Tag(), cuil = "20-" & dni & "-7"
+        Dim loc = Town(), dni = NewDni(), nya = Tag(), cuil = "20-" & dni & "-7"
         Dim id As UInteger
         adapter.Connection.Open()
         Try
@@ -47,7 +52,7 @@ Public Class PersonasDSTests
         End Try
         Try
             Assert.Equal(id, CUInt(adapter.ScalarQueryDni(dni)))
-            Assert.Equal(cuil, adapter.ExisteQuery(dni))
+            Assert.Equal(cuil, CStr(adapter.ExisteQuery(dni)))
             Assert.True(adapter.ScalarQueryMAXID().Value >= id)
             Assert.Equal(CUInt(TestDb.Exec("SELECT MAX(id_entidad) FROM entidad WHERE id_entidad <= ?p0", id)), id)
 
@@ -93,7 +98,7 @@ Public Class PersonasDSTests
     <Fact>
     Public Sub Entidad_DniIsUnique()
         Dim adapter As New PersonasDSTableAdapters.entidadTableAdapter()
-        Dim loc = Town(), dni = CUInt(NewKey())
+        Dim loc = Town(), dni = NewDni()
         Person(Tag(), dni, loc)
         Assert.Throws(Of MySqlException)(Function() adapter.Insert(Nothing, Tag(), Nothing, Nothing, Nothing, Nothing, Nothing, dni, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, loc))
     End Sub
@@ -109,7 +114,7 @@ Public Class PersonasDSTests
     <Fact>
     Public Sub DataTable1_Asociados()
         Dim adapter As New PersonasDSTableAdapters.DataTable1TableAdapter()
-        Dim loc = Town(), dni = CUInt(NewKey()), nya = Tag(), legajo = CUInt(NewKey())
+        Dim loc = Town(), dni = NewDni(), nya = Tag(), legajo = CUInt(NewKey())
         Dim ent = Member(nya, dni, legajo, "N", loc)
         Dim t As New PersonasDS.AsociadosDataTable()
 
@@ -137,7 +142,7 @@ Public Class PersonasDSTests
         Assert.Contains(adapter.GetDataByAsoQuery("no such name", legajo).Cast(Of PersonasDS.AsociadosRow)(), Function(x) x.id_entidad = ent)
         Dim all = adapter.GetDataAsociados()
         Assert.InRange(all.Count, 1, 100)
-        Assert.Equal("N", adapter.ScalarQueryHabilitado(ent))
+        Assert.Equal("N", CStr(adapter.ScalarQueryHabilitado(ent)))
         Assert.Null(adapter.ScalarQueryHabilitado(CUInt(NewKey())))
     End Sub
 
@@ -145,7 +150,7 @@ Public Class PersonasDSTests
     Public Sub Socios_InsertFillUpdateMaxLegajo()
         Dim adapter As New PersonasDSTableAdapters.sociosTableAdapter()
         Dim loc = Town(), legajo = CUInt(NewKey())
-        Dim ent = Person(Tag(), CUInt(NewKey()), loc)
+        Dim ent = Person(Tag(), NewDni(), loc)
         Dim cat = Put("cat_socio", "id_cat_afiliados", "descripcion, activo", "Jubilados j9", 1)
         Dim t As New PersonasDS.sociosDataTable()
         t.AddsociosRow(0, legajo, #2039-01-10#, "issb1", 1500.25D, "Maestro", "S", "CA 123", "N", 300.5D, 7, ent, CUShort(cat), #2039-11-30#)
@@ -196,7 +201,7 @@ Public Class PersonasDSTests
     <Fact>
     Public Sub DataTableProv_ProveedoresC()
         Dim adapter As New PersonasDSTableAdapters.DataTableProvTA()
-        Dim loc = Town(), dni = CUInt(NewKey()), nya = Tag(), fn = Tag(), legajo = CUInt(NewKey()), cat = CInt(NewKey())
+        Dim loc = Town(), dni = NewDni(), nya = Tag(), fn = Tag(), legajo = CUInt(NewKey()), cat = CInt(NewKey())
         Dim s = Supplier(nya, fn, dni, legajo, 0, CUInt(cat), loc)
         Dim cuil = "20-" & dni & "-1"
         Dim t As New PersonasDS.ProveedoresCDataTable()
@@ -239,7 +244,7 @@ Public Class PersonasDSTests
     Public Sub Proveedores_InsertFillScalarsUpdate()
         Dim adapter As New PersonasDSTableAdapters.proveedoresTableAdapter()
         Dim loc = Town(), legajo = CUInt(NewKey()), fn = Tag()
-        Dim ent = Person(Tag(), CUInt(NewKey()), loc)
+        Dim ent = Person(Tag(), NewDni(), loc)
         Dim iva = Put("iva", "id_iva", "id_iva, descript, importe", NewKey(), "Exento j9", 0D)
         Dim id As Integer
         adapter.Connection.Open()
@@ -360,7 +365,7 @@ Public Class PersonasDSTests
     <Fact>
     Public Sub PersonalCompleto_ByDniAndName()
         Dim adapter As New PersonasDSTableAdapters.PersonalCompletoTableAdapter()
-        Dim loc = Town(), dni = CUInt(NewKey()), nya = Tag()
+        Dim loc = Town(), dni = NewDni(), nya = Tag()
         Dim ent = Person(nya, dni, loc)
         Dim pers = Put("personal", "id_personal", "fecha_ing, id_entidad, tipo", #2039-06-01#, ent, "Enfermero")
         Dim t As New PersonasDS.PersonalCompletoDataTable()
@@ -376,7 +381,7 @@ Public Class PersonasDSTests
         Assert.Equal(0, adapter.FillByNyaDNI(t, nya, CInt(dni) + 1))
         Assert.Contains(adapter.GetData().Cast(Of PersonasDS.PersonalCompletoRow)(), Function(x) x.id_personal = pers)
         ' One who is no staff is not listed.
-        Person(nya & "x", CUInt(NewKey()), loc)
+        Person(nya & "x", NewDni(), loc)
         Assert.Equal(1, adapter.FillByNombre(t, nya & "%"))
     End Sub
 
@@ -384,8 +389,8 @@ Public Class PersonasDSTests
     Public Sub Personas_FamilyAgreementsAndNames()
         Dim adapter As New PersonasDSTableAdapters.PersonasTableAdapter()
         Dim loc = Town(), nya = Tag()
-        Dim titular = Person(nya & " titular", CUInt(NewKey()), loc)
-        Dim hijo = Person(nya & " hijo", CUInt(NewKey()), loc)
+        Dim titular = Person(nya & " titular", NewDni(), loc)
+        Dim hijo = Person(nya & " hijo", NewDni(), loc)
         Put("familiar", "id_entidad", "id_entidad, parentesco, tip_parentesco", hijo, titular, "Hijo")
         Dim conv = Put("convenio", "id_convenio", "id_entidad, bloqueado", titular, 0)
         Put("conveniados", "id_conveniado", "id_convenio, id_entidad", conv, hijo)
@@ -417,8 +422,8 @@ Public Class PersonasDSTests
     <Fact>
     Public Sub VistaConveniados_ByDniNameAndConvenio()
         Dim adapter As New PersonasDSTableAdapters.VistaConveniadosTableAdapter()
-        Dim loc = Town(), nya = Tag(), dni = CUInt(NewKey())
-        Dim empresa = Person(nya & " SA", CUInt(NewKey()), loc)
+        Dim loc = Town(), nya = Tag(), dni = NewDni()
+        Dim empresa = Person(nya & " SA", NewDni(), loc)
         Dim afiliado = Person(nya & " afiliado", dni, loc)
         Dim conv = Put("convenio", "id_convenio", "id_entidad, bloqueado", empresa, 0)
         Dim co = Put("conveniados", "id_conveniado", "id_convenio, id_entidad", conv, afiliado)

@@ -232,7 +232,7 @@ Namespace PersonasDSTableAdapters
             Me._commandCollection(4).Parameters.Add(param)
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "?legajo"
-            param.DbType = Global.System.Data.DbType.UInt16
+            param.DbType = Global.System.Data.DbType.UInt32
             param.IsNullable = true
             param.SourceColumn = "legajo"
             Me._commandCollection(4).Parameters.Add(param)
@@ -345,14 +345,14 @@ Namespace PersonasDSTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
-        Public Overloads Overridable Function FillByAsoQuery(ByVal dataTable As PersonasDS.AsociadosDataTable, ByVal nya As String, ByVal legajo As UShort) As Integer
+        Public Overloads Overridable Function FillByAsoQuery(ByVal dataTable As PersonasDS.AsociadosDataTable, ByVal nya As String, ByVal legajo As UInteger) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(4)
             If (nya Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("nya")
             Else
                 Me.Adapter.SelectCommand.Parameters(0).Value = CType(nya,String)
             End If
-            Me.Adapter.SelectCommand.Parameters(1).Value = CType(legajo,UShort)
+            Me.Adapter.SelectCommand.Parameters(1).Value = CType(legajo,UInteger)
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
@@ -363,14 +363,14 @@ Namespace PersonasDSTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.[Select], false)>  _
-        Public Overloads Overridable Function GetDataByAsoQuery(ByVal nya As String, ByVal legajo As UShort) As PersonasDS.AsociadosDataTable
+        Public Overloads Overridable Function GetDataByAsoQuery(ByVal nya As String, ByVal legajo As UInteger) As PersonasDS.AsociadosDataTable
             Me.Adapter.SelectCommand = Me.CommandCollection(4)
             If (nya Is Nothing) Then
                 Throw New Global.System.ArgumentNullException("nya")
             Else
                 Me.Adapter.SelectCommand.Parameters(0).Value = CType(nya,String)
             End If
-            Me.Adapter.SelectCommand.Parameters(1).Value = CType(legajo,UShort)
+            Me.Adapter.SelectCommand.Parameters(1).Value = CType(legajo,UInteger)
             Dim dataTable As PersonasDS.AsociadosDataTable = New PersonasDS.AsociadosDataTable()
             Me.Adapter.Fill(dataTable)
             Return dataTable

@@ -533,7 +533,7 @@ Namespace PersonasDSTableAdapters
             Me._commandCollection(11).CommandType = Global.System.Data.CommandType.Text
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "?DNI"
-            param.DbType = Global.System.Data.DbType.Object
+            param.DbType = Global.System.Data.DbType.UInt32
             param.Size = 1024
             param.IsNullable = true
             param.SourceColumn = ""
