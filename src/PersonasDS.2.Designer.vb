@@ -694,7 +694,7 @@ Partial Public Class PersonasDS
             Me.columnestcivil.MaxLength = 7
             Me.columnsexo.MaxLength = 9
             Me.columndom.MaxLength = 57
-            Me.columntelefono.MaxLength = 33
+            Me.columntelefono.MaxLength = 150
             Me.columndni.AllowDBNull = false
             Me.columntipo_doc.MaxLength = 10
             Me.columnmail.MaxLength = 50

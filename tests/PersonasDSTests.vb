@@ -25,8 +25,11 @@ Public Class PersonasDSTests
         Return CUShort(Put("localidades", "id_localidad", "nombre, cp, id_provincia", "Pueblo j9", 5500, prov))
     End Function
 
+    ' Phones as the database holds them: up to 150 characters.
+    Private Const Phones = "4231-5555 / 15-4555-1234 / 0351-4999999"
+
     Private Function Person(nya As String, dni As UInteger, loc As UShort) As UInteger
-        Return Put("entidad", "id_entidad", "cuil, nya, sexo, dom, dni, tipo_doc, id_localidad", "20-" & dni & "-1", nya, "Femenino", "Calle 1", dni, "DNI", loc)
+        Return Put("entidad", "id_entidad", "cuil, nya, sexo, dom, telefono, dni, tipo_doc, id_localidad", "20-" & dni & "-1", nya, "Femenino", "Calle 1", Phones, dni, "DNI", loc)
     End Function
 
     ' A DNI of the test's own: eight digits, as a CUIL holds it.
@@ -45,7 +48,7 @@ Public Class PersonasDSTests
         Dim id As UInteger
         adapter.Connection.Open()
         Try
-            Assert.Equal(1, adapter.Insert(cuil, nya, "Soltero", "Masculino", "Belgrano 12", "4231", #2039-03-04#, dni, "DNI", "a@b.ar", "0+", "obs", "Monotributo", Nothing, loc))
+            Assert.Equal(1, adapter.Insert(cuil, nya, "Soltero", "Masculino", "Belgrano 12", "4231", #2039-03-04#, dni, "DNI", "a@b.ar", "0+", "obs", "Monotributo", New Byte() {137, 80, 78, 71}, loc))
             id = CUInt(adapter.UltimoIDentidad())
         Finally
             adapter.Connection.Close()
@@ -64,7 +67,7 @@ Public Class PersonasDSTests
             Assert.Equal(#2039-03-04#, r.fechnac)
             Assert.Equal(dni, r.dni)
             Assert.Equal(CUInt(loc), r.id_localidad)
-            Assert.True(r.IsfotoNull())
+            Assert.Equal(New Byte() {137, 80, 78, 71}, r.foto)
             For Each fill In New Func(Of Integer)() {
                     Function() adapter.FillByDni(t, CInt(dni)), Function() adapter.FillByExisteDNI(t, CInt(dni)),
                     Function() adapter.FillByCuil(t, cuil), Function() adapter.FillByCuilDni(t, cuil, CInt(dni)),
@@ -83,12 +86,13 @@ Public Class PersonasDSTests
             Assert.Equal(1, adapter.FillByNombreParticulares(t, nya))
             Assert.Equal(nya, t(0).nya)
 
-            Assert.Equal(1, adapter.Update("27-" & dni & "-2", nya & "b", "Casado", "Femenino", "Mitre 3", "999", #2039-05-06#, dni, "LC", Nothing, "A-", Nothing, "Exento", Nothing, loc, id))
+            Assert.Equal(1, adapter.Update("27-" & dni & "-2", nya & "b", "Casado", "Femenino", "Mitre 3", Phones, #2039-05-06#, dni, "LC", Nothing, "A-", Nothing, "Exento", Nothing, loc, id))
             adapter.FillByID(t, CInt(id))
-            Assert.Equal({"27-" & dni & "-2", nya & "b", "Casado", "Femenino", "Mitre 3", "LC", "A-", "Exento"},
-                         {t(0).cuil, t(0).nya, t(0).estcivil, t(0).sexo, t(0).dom, t(0).tipo_doc, t(0).grupsang, t(0).iva})
+            Assert.Equal({"27-" & dni & "-2", nya & "b", "Casado", "Femenino", "Mitre 3", Phones, "LC", "A-", "Exento"},
+                         {t(0).cuil, t(0).nya, t(0).estcivil, t(0).sexo, t(0).dom, t(0).telefono, t(0).tipo_doc, t(0).grupsang, t(0).iva})
             Assert.Equal(#2039-05-06#, t(0).fechnac)
             Assert.True(t(0).IsmailNull())
+            Assert.True(t(0).IsfotoNull())
         Finally
             Assert.Equal(1, adapter.Delete(CInt(id)))
         End Try
@@ -126,6 +130,7 @@ Public Class PersonasDSTests
         Assert.Equal(#2039-02-01#, r.fecha_ing)
         Assert.Equal(1234.5, r.sueldo)
         Assert.Equal("Docente", r.cargo)
+        Assert.Equal(Phones, r.telefono)
         Assert.Equal("N", r.bloqueado)
         Assert.Equal("Pueblo j9", r.nombre)
         Assert.Equal(CShort(5500), r.cp)
