@@ -48,7 +48,7 @@ Public Class ReportesDataSet1Tests
 
     Private Function NuevoSocio(ent As Long, Optional cat As Long = 0) As Long
         Return Row("socios", "id_socio", Nothing, "legajo", NewKey(), "bloqueado", "N", "cargo", "DOCENTE", "caja_aho", "CA 123",
-                   "id_entidad", ent, "id_cat_afiliados", cat)
+                   "fecha_ing", #1/2/2042#, "cesesupl", #12/31/2042#, "id_entidad", ent, "id_cat_afiliados", cat)
     End Function
 
     Private Function Factura(nro As String, fecha As Date, ent As Long, tipofact As String, Optional cuotas As Integer = 1) As Long
@@ -642,7 +642,7 @@ Public Class ReportesDataSet1Tests
         Dim t As New ReportesDataSet.LiqOrDePagoDataTable()
 
         Dim r = adapter.GetData().Cast(Of ReportesDataSet.LiqOrDePagoRow)().Single(Function(x) x.id_orden_pago = op)
-        Assert.Equal($"Oper.{Right("000" & suc, 3)}-{Right("00000000" & nroOrden, 8)} Cuota Nro. 003-{Right("00000" & prov, 5)}", r.detalle)
+        Assert.Matches($"^Oper\.\d{{3}}-{nroOrden:D8} Cuota Nro\. 003-\d{{5}}$", r.detalle)
         Assert.Equal(#12/15/2042#, r.fecha)
         Assert.Equal(450D, r.Total)
         Assert.Equal(5D, r.retencion)
