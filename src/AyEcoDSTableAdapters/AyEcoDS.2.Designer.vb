@@ -443,6 +443,8 @@ Namespace AyEcoDSTableAdapters
             tableMapping.ColumnMappings.Add("descripcion", "descripcion")
             tableMapping.ColumnMappings.Add("debe", "debe")
             tableMapping.ColumnMappings.Add("haber", "haber")
+            tableMapping.ColumnMappings.Add("Expr1", "debe")
+            tableMapping.ColumnMappings.Add("Expr2", "haber")
             tableMapping.ColumnMappings.Add("vencimiento", "vencimiento")
             tableMapping.ColumnMappings.Add("id_diario", "id_diario")
             tableMapping.ColumnMappings.Add("id_suc", "id_suc")

@@ -162,7 +162,7 @@ Namespace AyEcoDSTableAdapters
             Me._commandCollection = New Global.MySql.Data.MySqlClient.MySqlCommand(2) {}
             Me._commandCollection(0) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
-            Me._commandCollection(0).CommandText = "SELECT id_ayu_eco, fecha_p, nro_cuota, id_t_ayu_eco, importe, nro_ayuda FROM ayu_"& _ 
+            Me._commandCollection(0).CommandText = "SELECT id_ayu_eco, id_suc, fecha_p, nro_cuota, id_t_ayu_eco, importe, nro_ayuda FROM ayu_"& _ 
                 "econo"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.MySql.Data.MySqlClient.MySqlCommand()
