@@ -340,12 +340,10 @@ Partial Public Class ContableDS
             MyBase.Columns.Add(Me.columnid_entidad)
             Me.columnid_op_int = New Global.System.Data.DataColumn("id_op_int", GetType(UInteger), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnid_op_int)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnid_op_int, Me.columnid_entidad}, true))
             Me.columnnya.MaxLength = 50
             Me.columndescripcion.MaxLength = 40
             Me.columndom.MaxLength = 57
             Me.columnid_entidad.AllowDBNull = false
-            Me.columnid_op_int.AllowDBNull = false
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
