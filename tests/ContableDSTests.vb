@@ -138,12 +138,11 @@ Public Class ContableDSTests
     <Fact>
     Public Sub Cuentas_FixedLists()
         Dim adapter As New ContableDSTableAdapters.cuentasTableAdapter()
-        Dim added As New List(Of Integer)
-        For Each id In {11320016, 52000006, 11320018}
-            If CLng(TestDb.Exec("SELECT COUNT(*) FROM cuentas WHERE id_cuentas = ?p0", id)) = 0 Then
-                TestDb.Exec("INSERT INTO cuentas (id_cuentas, descripcion, imputable) VALUES (?p0, 'Fija j67', 'SI')", id)
-                added.Add(id)
-            End If
+        ' The lists show these fixed accounts only while imputable; others' tests may hold them too: put back what they had.
+        Dim had As New Dictionary(Of Integer, Object)
+        For Each c In {(11320016, "CERTIFICACIONES"), (52000006, "CUOTA SOCIAL"), (11320018, "REINTEGROS")}
+            had(c.Item1) = TestDb.Exec("SELECT imputable FROM cuentas WHERE id_cuentas = ?p0", c.Item1)
+            TestDb.Exec("INSERT INTO cuentas (id_cuentas, descripcion, imputable) VALUES (?p0, ?p1, 'SI') ON DUPLICATE KEY UPDATE imputable = 'SI'", c.Item1, c.Item2)
         Next
         Try
             Dim table As New ContableDS.cuentasDataTable()
@@ -158,8 +157,8 @@ Public Class ContableDSTests
             adapter.FillByCuentasReintegros(table)
             Assert.Equal({11320018UI, 52000006UI}, table.Cast(Of ContableDS.cuentasRow)().Select(Function(r) r.id_cuentas))
         Finally
-            For Each id In added
-                TestDb.Exec("DELETE FROM cuentas WHERE id_cuentas = ?p0", id)
+            For Each kv In had
+                TestDb.Exec("UPDATE cuentas SET imputable = ?p0 WHERE id_cuentas = ?p1", If(kv.Value, DBNull.Value), kv.Key)
             Next
         End Try
     End Sub
