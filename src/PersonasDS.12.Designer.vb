@@ -474,7 +474,7 @@ Partial Public Class PersonasDS
             Me.columnid_entidad.AllowDBNull = false
             Me.columnid_entidad.Unique = true
             Me.columnid_cat_afiliados.AllowDBNull = false
-            Me.columncesesupl.AllowDBNull = false
+            Me.columncesesupl.AllowDBNull = true
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
