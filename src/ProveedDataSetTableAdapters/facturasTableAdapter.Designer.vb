@@ -283,7 +283,7 @@ Namespace ProveedDataSetTableAdapters
             Me._commandCollection(5).CommandType = Global.System.Data.CommandType.Text
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "?idsuc"
-            param.DbType = Global.System.Data.DbType.[Object]
+            param.DbType = Global.System.Data.DbType.Int16
             param.Size = 1024
             param.IsNullable = true
             param.SourceColumn = "id_suc"

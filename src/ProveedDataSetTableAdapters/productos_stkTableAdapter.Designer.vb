@@ -273,7 +273,7 @@ Namespace ProveedDataSetTableAdapters
             Me._commandCollection(5) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(5).Connection = Me.Connection
             Me._commandCollection(5).CommandText = "SELECT  distinct  ps.id, ps.costo, ps.precio, ps.id_prod, ps.vendido, ps.id_prov"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "FROM         productos_stk ps "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "FROM         productos_stk ps INNER JOIN productos ON productos.id_prod = ps.id_prod "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "INNER JOIN movimientos m ON m.id = ps.id AND m.id_movimiento=(SELECT id_movimiento from movimientos where id=ps.id  order by fecha desc,hora desc limit 1) "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "where (m.estado LIKE 'INGRESO' OR  m.estado LIKE 'RECIBIDO') AND m.id_suc =  ?idsucursal and ps.vendido = 0 and  productos.cod_bar LIKE ?cod_bar"
             Me._commandCollection(5).CommandType = Global.System.Data.CommandType.Text
@@ -294,7 +294,7 @@ Namespace ProveedDataSetTableAdapters
             Me._commandCollection(6) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(6).Connection = Me.Connection
             Me._commandCollection(6).CommandText = "SELECT  distinct  ps.id, ps.costo, ps.precio, ps.id_prod, ps.vendido, ps.id_prov"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "FROM         productos_stk ps "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "FROM         productos_stk ps INNER JOIN productos ON productos.id_prod = ps.id_prod "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "INNER JOIN movimientos m ON m.id = ps.id AND m.id_movimiento=(SELECT id_movimiento from movimientos where id=ps.id order  by fecha desc,hora desc limit 1) "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "where (m.estado LIKE 'INGRESO' OR  m.estado LIKE 'RECIBIDO') AND m.id_suc =  ?idsucursal and ps.vendido = 0 and productos.descrip LIKE ?descr"
             Me._commandCollection(6).CommandType = Global.System.Data.CommandType.Text
