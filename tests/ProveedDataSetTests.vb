@@ -166,9 +166,14 @@ Public Class ProveedDataSetTests
         Dim s = NewStock()
         Dim ent = CUInt(s.Ent)
         Try
+            adapter.Connection.Open() ' last_insert_id() is the session's: Insert and the query share it
             adapter.Insert("2040-1", "B", #2040-05-06#, "CF", "CONTADO", ent, Nothing)
             Dim id = CUInt(TestDb.Exec("SELECT id_factura FROM facturas WHERE id_entidad = ?p0", ent))
             Assert.Equal(CLng(id), adapter.LastInsertIDScalarQuery())
+            adapter.Connection.Close()
+            Dim t As New ProveedDataSet.facturasDataTable()
+            adapter.Fill(t)
+            Assert.True(t.Cast(Of ProveedDataSet.facturasRow)().Single(Function(x) x.id_factura1 = id).IscuotasNull())
             TestDb.Exec("INSERT INTO vendidos (id_factura, id_linea, id) VALUES (?p0, 1, ?p1)", id, s.Stk)
             Assert.Equal(CLng(id), CLng(adapter.ScalarQueryMaxIdFact(s.Suc)))
         Finally
@@ -183,8 +188,10 @@ Public Class ProveedDataSetTests
         Dim adapter As New ProveedDataSetTableAdapters.movimientosTableAdapter()
         Dim s = NewStock()
         Try
+            adapter.Connection.Open() ' last_insert_id() is the session's: Insert and the query share it
             Assert.Equal(1, adapter.Insert(#2040-01-03#, "11:00", "TRANSLADO", CUInt(s.Stk), CShort(s.Suc), 7S))
             Dim last = CInt(adapter.LastInsertIDScalarQuery())
+            adapter.Connection.Close()
             Dim first = CInt(TestDb.Exec("SELECT MIN(id_movimiento) FROM movimientos WHERE id = ?p0", s.Stk))
             Assert.Equal(CLng(last), CLng(TestDb.Exec("SELECT MAX(id_movimiento) FROM movimientos WHERE id = ?p0", s.Stk)))
             Assert.True(adapter.UltimoScalarQuery() >= last)
@@ -269,8 +276,10 @@ Public Class ProveedDataSetTests
         Dim s = NewStock()
         Try
             ' a second unit of the product, entered through the adapter, moved to the branch
+            adapter.Connection.Open() ' last_insert_id() is the session's: Insert and the query share it
             Assert.Equal(1, adapter.Insert(11D, 22D, s.Prod, False, s.IdProv, 0, 0))
             Dim id2 = CUInt(adapter.LastInsertIDScalarQuery())
+            adapter.Connection.Close()
             AddMov(s, CInt(id2), "INGRESO", "10:30")
             Dim ids = Function(fill As Action(Of ProveedDataSet.productos_stkDataTable)) As UInteger()
                           Dim x As New ProveedDataSet.productos_stkDataTable()
@@ -349,6 +358,7 @@ Public Class ProveedDataSetTests
             Assert.Equal(2L, units(Sub(x) adapter.FillByCodigoBarra(x, CStr(s.Suc), "X" & s.Prod)))
             Assert.Equal(2L, units(Sub(x) adapter.FillByDescripcion(x, CStr(s.Suc), "J10 prod " & s.Prod)))
             Assert.Equal(2L, units(Sub(x) adapter.FillByDescripRubro(x, "%", s.Descrip, s.Rubro)))
+            Assert.Equal(2L, units(Sub(x) adapter.FillByLimitado(x, s.Suc)))
             ' a sold unit and one moved away are not in stock
             TestDb.Exec("UPDATE productos_stk SET vendido = 1 WHERE id = ?p0", s.Stk)
             AddMov(s, id2, "TRANSLADO", "11:00")
