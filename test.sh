@@ -13,6 +13,8 @@ if ! mysqladmin ping >/dev/null 2>&1; then
 fi
 mysql -e "DROP DATABASE IF EXISTS taltavel; DROP DATABASE IF EXISTS ecom;"
 mysql < db/taltavel.sql
+# Branch 69 is the fixed 'TODAS' row that sucursalesTableAdapter.FillBySucuTodas adds: the tests' own branches come after it.
+mysql -e "ALTER TABLE taltavel.sucursales AUTO_INCREMENT = 100"
 for h in localhost 127.0.0.1; do
   mysql -e "CREATE USER IF NOT EXISTS 'taltavel'@'$h' IDENTIFIED BY 'taltavel';
             GRANT ALL ON taltavel.* TO 'taltavel'@'$h'; GRANT ALL ON ecom.* TO 'taltavel'@'$h';"

@@ -25,8 +25,9 @@ Public Class ReportesDataSet2Tests
 
     ' A branch of the test's own (id_suc is SMALLINT UNSIGNED, the adapters take it as Short).
     Private Function Suc() As Short
-        Dim s = CShort(20000 + NewKey() Mod 12000)
-        Ins("sucursales", "id_suc, sucursal", s, "SUC " & s)
+        Dim s = CShort(TestDb.Exec("INSERT INTO sucursales (sucursal) VALUES ('SUC'); SELECT LAST_INSERT_ID()"))
+        TestDb.Exec("UPDATE sucursales SET sucursal = ?p0 WHERE id_suc = ?p1", "SUC " & s, s)
+        made.Add(New KeyValuePair(Of String, Object)("DELETE FROM sucursales WHERE id_suc = ?p0", s))
         Return s
     End Function
 
