@@ -1,3 +1,6 @@
+' The test classes share one database, whose reports sum and list every row: they run one at a time.
+<Assembly: CollectionBehavior(DisableTestParallelization:=True)>
+
 ' Plain parameterised SQL for the tests' own rows, on the connection that the library's setting gives.
 Friend Module TestDb
     Friend ReadOnly ConnectionString As String = New modDataSet.comprobantesDsTableAdapters.comprobantes_situTableAdapter().Connection.ConnectionString
