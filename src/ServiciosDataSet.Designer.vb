@@ -866,7 +866,7 @@ Public Class ServiciosDataSet
             Me.columnnya.MaxLength = 50
             Me.columncargo.MaxLength = 60
             Me.columndom.MaxLength = 57
-            Me.columntelefono.MaxLength = 33
+            Me.columntelefono.MaxLength = 150
             Me.columncategoria.AllowDBNull = false
             Me.columncategoria.MaxLength = 40
             Me.columnactivo.AllowDBNull = false
