@@ -350,9 +350,7 @@ Partial Public Class SubsidiosDS
             Me.columngrupsang.MaxLength = 3
             Me.columnobserv.MaxLength = 30
             Me.columniva.MaxLength = 24
-            Me.columnid_subsidios1.AllowDBNull = false
             Me.columnid_subsidios1.Caption = "id_subsidios"
-            Me.columnid_tipo_sub1.AllowDBNull = false
             Me.columnid_tipo_sub1.Caption = "id_tipo_sub"
             Me.columnimporte1.Caption = "importe"
             Me.columnid_localidad1.Caption = "id_localidad"

@@ -207,7 +207,7 @@ Namespace SubsidiosDSTableAdapters
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(2) = New Global.MySql.Data.MySqlClient.MySqlCommand
             Me._commandCollection(2).Connection = Me.Connection
-            Me._commandCollection(2).CommandText = "select CONVERT(concat(?CharCategoria,ifnull(max(substr(nro_subsidio,2)),0)+1), CH"& _ 
+            Me._commandCollection(2).CommandText = "select CONVERT(concat(?CharCategoria,ifnull(max(substr(nro_subsidio,2)+0),0)+1), CH"& _ 
                 "AR(20)) as nrosubsidio from subsidios where left(nro_subsidio,1)=?CharCategoria"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.MySql.Data.MySqlClient.MySqlParameter = New Global.MySql.Data.MySqlClient.MySqlParameter

@@ -112,14 +112,14 @@ Namespace SubsidiosDSTableAdapters
             tableMapping.ColumnMappings.Add("observ", "observ")
             tableMapping.ColumnMappings.Add("iva", "iva")
             tableMapping.ColumnMappings.Add("foto", "foto")
-            tableMapping.ColumnMappings.Add("id_subsidios", "id_subsidios1")
-            tableMapping.ColumnMappings.Add("id_tipo_sub", "id_tipo_sub1")
+            tableMapping.ColumnMappings.Add("id_subsidios", "id_subsidios")
+            tableMapping.ColumnMappings.Add("id_tipo_sub", "id_tipo_sub")
             tableMapping.ColumnMappings.Add("Expr1", "Expr1")
-            tableMapping.ColumnMappings.Add("importe", "importe1")
+            tableMapping.ColumnMappings.Add("importe", "importe")
             tableMapping.ColumnMappings.Add("Expr2", "Expr2")
             tableMapping.ColumnMappings.Add("Expr3", "Expr3")
             tableMapping.ColumnMappings.Add("Expr4", "Expr4")
-            tableMapping.ColumnMappings.Add("id_localidad", "id_localidad1")
+            tableMapping.ColumnMappings.Add("id_localidad", "id_localidad")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
