@@ -797,7 +797,7 @@ Public Class ServiciosDataSet
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overloads Function AddVistaSocioRow(ByVal legajo As UInteger, ByVal nya As String, ByVal sueldo As Double, ByVal cargo As String, ByVal dom As String, ByVal telefono As String, ByVal categoria As String, ByVal activo As UInteger, ByVal dni As UInteger, ByVal id_socio As UInteger, ByVal id_entidad As UInteger) As VistaSocioRow
+        Public Overloads Function AddVistaSocioRow(ByVal legajo As UInteger, ByVal nya As String, ByVal sueldo As Decimal, ByVal cargo As String, ByVal dom As String, ByVal telefono As String, ByVal categoria As String, ByVal activo As UInteger, ByVal dni As UInteger, ByVal id_socio As UInteger, ByVal id_entidad As UInteger) As VistaSocioRow
             Dim rowVistaSocioRow As VistaSocioRow = CType(Me.NewRow,VistaSocioRow)
             Dim columnValuesArray() As Object = New Object() {legajo, nya, sueldo, cargo, dom, telefono, categoria, activo, dni, id_socio, id_entidad}
             rowVistaSocioRow.ItemArray = columnValuesArray
@@ -843,7 +843,7 @@ Public Class ServiciosDataSet
             MyBase.Columns.Add(Me.columnlegajo)
             Me.columnnya = New Global.System.Data.DataColumn("nya", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnnya)
-            Me.columnsueldo = New Global.System.Data.DataColumn("sueldo", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
+            Me.columnsueldo = New Global.System.Data.DataColumn("sueldo", GetType(Decimal), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnsueldo)
             Me.columncargo = New Global.System.Data.DataColumn("cargo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columncargo)
@@ -1418,10 +1418,10 @@ Public Class ServiciosDataSet
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Property sueldo() As Double
+        Public Property sueldo() As Decimal
             Get
                 Try 
-                    Return CType(Me(Me.tableVistaSocio.sueldoColumn),Double)
+                    Return CType(Me(Me.tableVistaSocio.sueldoColumn),Decimal)
                 Catch e As Global.System.InvalidCastException
                     Throw New Global.System.Data.StrongTypingException("El valor de la columna 'sueldo' de la tabla 'VistaSocio' es DBNull.", e)
                 End Try

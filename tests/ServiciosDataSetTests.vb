@@ -91,7 +91,7 @@ Public Class ServiciosDataSetTests
             Assert.Equal(CUInt(socio), row.id_socio)
             Assert.Equal(CUInt(legajo), row.legajo)
             Assert.Equal(nombre, row.nya)
-            Assert.Equal(1234.56D, CDec(row.sueldo))
+            Assert.Equal(1234.56D, row.sueldo)
             Assert.Equal("Docente", row.cargo)
             Assert.Equal("Calle 1", row.dom)
             Assert.Equal("4455-1234 int. 12 / 15-5555-6666 (celular)", row.telefono)
