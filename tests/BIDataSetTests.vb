@@ -16,8 +16,10 @@ Public Class BIDataSetTests
         Next
     End Sub
 
-    Private Shared Function Monto(table As System.Data.DataTable, sucursal As String) As Decimal
-        Return CDec(table.Select("sucursal = '" & sucursal & "'").Single()("monto"))
+    ' The amount of the branch's group for that month of 2044 (other years' rows of the branch make groups of their own).
+    Private Shared Function Monto(table As System.Data.DataTable, sucursal As String, mes As Integer) As Decimal
+        Dim desde As New Date(2044, mes, 1)
+        Return CDec(table.Select(String.Format("sucursal = '{0}' AND fecha >= #{1:MM/dd/yyyy}# AND fecha < #{2:MM/dd/yyyy}#", sucursal, desde, desde.AddMonths(1))).Single()("monto"))
     End Function
 
     <Fact>
@@ -39,7 +41,7 @@ Public Class BIDataSetTests
             Assert.Equal(3, row.fecha.Month)
 
             adapter.Fill(t)
-            Assert.Equal(100D + 50D + 999D - 30D, CDec(t.Select("sucursal = '" & nombre & "' AND fecha < #2044-04-01#").Single()("monto")))
+            Assert.Equal(100D + 50D + 999D - 30D, Monto(t, nombre, 3))
         Finally
             Borrar(suc)
         End Try
@@ -59,12 +61,12 @@ Public Class BIDataSetTests
             Dim adapter As New BIDataSetTableAdapters.ResumenDirectaTableAdapter()
             Dim t As New BIDataSet.ResumenDirectaDataTable()
             adapter.FillByFechas(t, #2044-05-01#, #2044-05-31#)
-            Assert.Equal(14D, Monto(t, nombre))
+            Assert.Equal(14D, Monto(t, nombre, 5))
             adapter.FillByFechasFarmacia(t, #2044-05-01#, #2044-05-31#)
-            Assert.Equal(22D, Monto(t, nombre))
+            Assert.Equal(22D, Monto(t, nombre, 5))
             adapter.FillByFechasHoteleria(t, #2044-05-01#, #2044-05-31#)
-            Assert.Equal(300D, Monto(t, nombre))
-            Assert.Equal(4336D, Monto(adapter.GetData(), nombre))
+            Assert.Equal(300D, Monto(t, nombre, 5))
+            Assert.Equal(4336D, Monto(adapter.GetData(), nombre, 5))
         Finally
             Borrar(suc)
         End Try
@@ -86,7 +88,7 @@ Public Class BIDataSetTests
             Assert.Equal(2, adapter.FillByFechas(t, #2044-06-01#, #2044-06-30#))
             Assert.Equal({grande, chica}, {t(0).sucursal, t(1).sucursal})
             Assert.Equal({80D, 40D}, {t(0).monto, t(1).monto})
-            Assert.Equal(1180D, Monto(adapter.GetData(), grande))
+            Assert.Equal(1180D, Monto(adapter.GetData(), grande, 6))
         Finally
             Borrar(s1, s2)
         End Try
@@ -105,7 +107,7 @@ Public Class BIDataSetTests
             Assert.Equal(1, adapter.FillByFechas(t, #2044-07-01#, #2044-07-31#))
             Assert.Equal(35D, t(0).monto)
             Assert.Equal(nombre, adapter.GetDataBy(#2044-07-01#, #2044-07-31#)(0).sucursal)
-            Assert.Equal(1035D, Monto(adapter.GetData(), nombre))
+            Assert.Equal(1035D, Monto(adapter.GetData(), nombre, 7))
         Finally
             Borrar(suc)
         End Try

@@ -5,8 +5,8 @@ Public Class ServiciosDataSetTests
     End Function
 
     Private Shared Function NewSocio(nya As String, legajo As Integer, cat As Integer) As Integer
-        Dim ent = TestDb.Exec("INSERT INTO entidad (nya, dni, dom, telefono, id_localidad) VALUES (?p0, ?p1, 'Calle 1', '4455-1234 int. 12 / 15-5555-6666 (celular)', 1); SELECT LAST_INSERT_ID()", nya, NewKey())
-        Return CInt(TestDb.Exec("INSERT INTO socios (legajo, sueldo, cargo, bloqueado, id_entidad, id_cat_afiliados) VALUES (?p0, 1234.56, 'Docente', 'N', ?p1, ?p2); SELECT LAST_INSERT_ID()", legajo, ent, cat))
+        Dim ent = TestDb.Exec("INSERT INTO entidad (nya, dni, sexo, dom, telefono, id_localidad) VALUES (?p0, ?p1, 'F', 'Calle 1', '4455-1234 int. 12 / 15-5555-6666 (celular)', 1); SELECT LAST_INSERT_ID()", nya, NewKey())
+        Return CInt(TestDb.Exec("INSERT INTO socios (legajo, fecha_ing, sueldo, cargo, bloqueado, id_entidad, id_cat_afiliados, cesesupl) VALUES (?p0, '2044-01-02', 1234.56, 'Docente', 'N', ?p1, ?p2, '2044-12-31'); SELECT LAST_INSERT_ID()", legajo, ent, cat))
     End Function
 
     Private Shared Function NewServicio(desc As String) As Integer

@@ -19,7 +19,7 @@ Public Class SubsidiosDSTests
         End Sub
 
         Private Shared Function Entidad(nya As String, dni As Integer) As Integer
-            Return CInt(TestDb.Exec("INSERT INTO entidad (nya, dni, dom, tipo_doc, estcivil, id_localidad) VALUES (?p0, ?p1, 'Calle 2', 'DNI', 'CASADO', 1); SELECT LAST_INSERT_ID()", nya, dni))
+            Return CInt(TestDb.Exec("INSERT INTO entidad (nya, dni, sexo, dom, tipo_doc, estcivil, id_localidad) VALUES (?p0, ?p1, 'F', 'Calle 2', 'DNI', 'CASADO', 1); SELECT LAST_INSERT_ID()", nya, dni))
         End Function
 
         Public Function Subsidio(idEntidad As Integer, parentesco As Integer, Optional anulado As Integer = 0) As Integer
