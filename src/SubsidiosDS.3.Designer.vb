@@ -329,7 +329,6 @@ Partial Public Class SubsidiosDS
             MyBase.Columns.Add(Me.columnExpr4)
             Me.columnid_localidad1 = New Global.System.Data.DataColumn("id_localidad1", GetType(UShort), Nothing, Global.System.Data.MappingType.Element)
             MyBase.Columns.Add(Me.columnid_localidad1)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columndni}, false))
             Me.columnid_subsidios.AllowDBNull = false
             Me.columnfecha_presentacion.AllowDBNull = false
             Me.columnobservaciones.MaxLength = 150
@@ -344,7 +343,6 @@ Partial Public Class SubsidiosDS
             Me.columnsexo.MaxLength = 9
             Me.columndom.MaxLength = 57
             Me.columntelefono.MaxLength = 150
-            Me.columndni.Unique = true
             Me.columntipo_doc.MaxLength = 9
             Me.columnmail.MaxLength = 50
             Me.columngrupsang.MaxLength = 3

@@ -173,10 +173,11 @@ Public Class SubsidiosDSTests
     Public Sub Tabla_SubsidiesWithTypeRelativeAndPerson()
         Using f As New Familia()
             Dim s = f.Subsidio(f.Hijo, f.Titular)
+            Dim segundo = f.Subsidio(f.Hijo, f.Titular)   ' one person, two subsidies: the person's dni comes twice
             Dim adapter As New SubsidiosDSTableAdapters.TablaTableAdapter()
             Dim t As New SubsidiosDS.TablaDataTable()
-            Assert.Equal(1, adapter.FillByNyA(t, "Hijo " & f.Key))
-            Dim row = t(0)
+            Assert.Equal(2, adapter.FillByNyA(t, "Hijo " & f.Key))
+            Dim row = t.Cast(Of SubsidiosDS.TablaRow)().Single(Function(r) r.id_subsidios = CUInt(s))
             Assert.Equal(CUInt(s), row.id_subsidios)
             Assert.Equal(#2044-09-01#, row.fecha_presentacion)
             Assert.Equal(CShort(f.Tipo), row.id_tipo_sub)
