@@ -752,8 +752,8 @@ CREATE TABLE ssub_tema (
 CREATE TABLE caja_archivo (
   nro_caja INT NOT NULL,
   id_caja INT UNSIGNED NOT NULL AUTO_INCREMENT,
-  fecha_desde DATE NOT NULL,
-  fecha_hasta DATE NOT NULL,
+  fecha_desde DATETIME NOT NULL,
+  fecha_hasta DATETIME NOT NULL,
   nro_desde INT NOT NULL,
   fecha_vencimiento DATE NULL,
   nro_hasta INT NOT NULL,

@@ -117,6 +117,11 @@ Namespace ArchivoDSTableAdapters
             tableMapping.ColumnMappings.Add("id_sstema1", "id_sstema1")
             tableMapping.ColumnMappings.Add("descripcion2", "descripcion2")
             tableMapping.ColumnMappings.Add("vencimiento", "vencimiento")
+            tableMapping.ColumnMappings.Add("Expr1", "id_tema1")
+            tableMapping.ColumnMappings.Add("Expr2", "id_subtema1")
+            tableMapping.ColumnMappings.Add("Expr3", "descripcion1")
+            tableMapping.ColumnMappings.Add("Expr4", "id_sstema1")
+            tableMapping.ColumnMappings.Add("Expr5", "descripcion2")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         
