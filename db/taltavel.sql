@@ -27,7 +27,7 @@ CREATE TABLE localidades (
 );
 
 CREATE TABLE iva (
-  id_iva INT UNSIGNED NOT NULL,
+  id_iva INT UNSIGNED NOT NULL AUTO_INCREMENT,
   descript VARCHAR(30),
   importe DECIMAL(12,2),
   PRIMARY KEY (id_iva)

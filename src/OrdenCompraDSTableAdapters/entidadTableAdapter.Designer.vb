@@ -163,7 +163,6 @@ Namespace OrdenCompraDSTableAdapters
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "?dni"
             param.DbType = Global.System.Data.DbType.Object
-            param.Size = 1024
             param.IsNullable = true
             param.SourceColumn = ""
             Me._commandCollection(3).Parameters.Add(param)
