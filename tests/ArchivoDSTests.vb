@@ -1,9 +1,4 @@
 Public Class ArchivoDSTests
-    ' Inserts a row into a lookup table with a smallint auto-increment key and returns that key.
-    Private Shared Function NewId(sql As String, ParamArray values() As Object) As Short
-        Return CShort(TestDb.Exec(sql & "; SELECT LAST_INSERT_ID()", values))
-    End Function
-
     Private Class Lookups
         Public Tema, Subtema, Sstema, Lugar, Area, Seccion As Short
         Public Key As Integer = NewKey()

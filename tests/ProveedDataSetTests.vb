@@ -6,10 +6,6 @@ Public Class ProveedDataSetTests
         Public CodBar, Descrip As String
     End Class
 
-    Private Shared Function NewId(sql As String, ParamArray values() As Object) As Integer
-        Return CInt(TestDb.Exec(sql & "; SELECT LAST_INSERT_ID()", values))
-    End Function
-
     Private Shared Function NewStock() As Stock
         Dim s As New Stock With {.Ent = NewKey(), .IdProv = NewKey(), .Legajo = NewKey(), .Prod = NewKey(), .Stk = NewKey(), .Rubro = 2040}
         s.CodBar = "J1" & s.Prod

@@ -38,9 +38,6 @@ Public Class Reportes2DataSetTests
         Exec("INSERT IGNORE INTO cuentas SET id_cuentas=?p0, descripcion=?p1", id, descripcion)
     End Sub
 
-    Private Shared Function Rows(Of T As Data.DataRow)(table As Data.DataTable) As List(Of T)
-        Return table.Rows.Cast(Of T)().ToList()
-    End Function
 
     <Fact>
     Public Sub AyudaRefinanciacion_FillBy_OneRowPerInstallmentOfTheAid()

@@ -69,9 +69,6 @@ Public Class ReportesDataSet2Tests
         TestDb.Exec($"UPDATE libro_diario SET {col} = ?p0 WHERE id_diario = ?p1", value, id)
     End Sub
 
-    Private Shared Function Rows(Of T As System.Data.DataRow)(table As System.Data.DataTable) As List(Of T)
-        Return table.Rows.Cast(Of T)().ToList()
-    End Function
 
     ' A sold medicine: 2 units on one invoice line of 2043-05-02, and 2 units still in stock at the branch.
     Private Function VentaMedicamento(s As Short, lab As String) As Long

@@ -26,4 +26,14 @@ Friend Module TestDb
             End Using
         End Using
     End Function
+
+    ' Runs an INSERT with ?p0, ?p1... and returns the auto-increment key it made.
+    Friend Function NewId(sql As String, ParamArray values() As Object) As Integer
+        Return CInt(Exec(sql & "; SELECT LAST_INSERT_ID()", values))
+    End Function
+
+    ' The rows of a typed table as a list of its typed rows.
+    Friend Function Rows(Of T As System.Data.DataRow)(table As System.Data.DataTable) As List(Of T)
+        Return table.Rows.Cast(Of T)().ToList()
+    End Function
 End Module
