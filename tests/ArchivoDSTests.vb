@@ -34,6 +34,7 @@ Public Class ArchivoDSTests
     <Fact>
     Public Sub Tablas_QueriesJoinTopicsAndFilterBoxes()
         Dim l As New Lookups()
+        Dim other As Short
         Try
             Dim nroDesde = NewKey()
             Dim live = l.AddBox(nroDesde, #2035-06-30#)
@@ -77,14 +78,20 @@ Public Class ArchivoDSTests
             adapter.FillByNroCaja(t, gone)
             Assert.Empty(t)
 
-            adapter.FillByTemSubSs(t, l.Tema.ToString(), l.Subtema.ToString(), "%")
-            Assert.Equal({live, gone, expired}.OrderBy(Function(n) n), Nros().OrderBy(Function(n) n))
+            ' The third filter is the sub-sub-subject: a box moved to another one is listed under that one alone.
+            other = NewId("INSERT INTO ssub_tema (descripcion, vencimiento) VALUES (?p0, 5)", "SS2" & l.Key)
+            TestDb.Exec("UPDATE caja_archivo SET id_sstema = ?p0 WHERE nro_caja = ?p1", other, expired)
+            adapter.FillByTemSubSs(t, l.Tema.ToString(), l.Subtema.ToString(), l.Sstema.ToString())
+            Assert.Equal({live, gone}.OrderBy(Function(n) n), Nros().OrderBy(Function(n) n))
+            adapter.FillByTemSubSs(t, l.Tema.ToString(), l.Subtema.ToString(), other.ToString())
+            Assert.Equal({expired}, Nros())
 
             adapter.FillByVencimiento(t)
             Assert.Contains(expired, Nros())
             Assert.DoesNotContain(live, Nros())
         Finally
             l.Clean()
+            TestDb.Exec("DELETE FROM ssub_tema WHERE id_sstema = ?p0", other)
         End Try
     End Sub
 

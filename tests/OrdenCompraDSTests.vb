@@ -255,8 +255,7 @@ Public Class OrdenCompraDSTests
 
             Assert.Equal(3.75D, adapter.ScalarPorcent(legajo).Value)
             Assert.False(adapter.ScalarPorcent(legajo + 1).HasValue)
-            ' The query's first column is condimpgan.
-            Assert.Equal("NO", adapter.IdProvScalarQuery(legajo))
+            Assert.Equal(CStr(prov), adapter.IdProvScalarQuery(legajo))
             Assert.Null(adapter.IdProvScalarQuery(legajo + 1))
         Finally
             TestDb.Exec("DELETE FROM cheque WHERE id_orden_pago = ?p0", opPaid)

@@ -222,7 +222,7 @@ Namespace OrdenCompraDSTableAdapters
             Me._commandCollection(3).Parameters.Add(param)
             Me._commandCollection(4) = New MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(4).Connection = Me.Connection
-            Me._commandCollection(4).CommandText = "SELECT condimpgan, dgr, financiacion, fnombre, id_entidad, id_iva, id_prov, lega"& _ 
+            Me._commandCollection(4).CommandText = "SELECT id_prov, dgr, financiacion, fnombre, id_entidad, id_iva, condimpgan, lega"& _ 
                 "jo_prov, porcentaje FROM proveedores WHERE (legajo_prov = ?legajo)"
             Me._commandCollection(4).CommandType = Global.System.Data.CommandType.Text
             param = New MySql.Data.MySqlClient.MySqlParameter()
