@@ -359,7 +359,7 @@ Namespace PersonasDSTableAdapters
                 "FROM         entidad e INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                      localidades l ON l.id_localidad = e.id_localidad INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                      provincias p ON p.id_provincia = l.id_provincia LEFT OUTER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
-                "                      familiar f ON e.id_entidad = f.parentesco LEFT OUTER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
+                "                      familiar f ON e.id_entidad = f.id_entidad LEFT OUTER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                      personal pe ON e.id_entidad = pe.id_entidad" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "LEFT OUTER JOIN entidad e2 on e2.id_entidad=f.parentesco"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
@@ -370,7 +370,7 @@ Namespace PersonasDSTableAdapters
                 "FROM         entidad e INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                      localidades l ON l.id_localidad = e.id_localidad INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                      provincias p ON p.id_provincia = l.id_provincia LEFT OUTER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
-                "                      familiar f ON e.id_entidad = f.parentesco LEFT OUTER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
+                "                      familiar f ON e.id_entidad = f.id_entidad LEFT OUTER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                      personal pe ON e.id_entidad = pe.id_entidad INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                      conveniados co ON co.id_entidad = e.id_entidad"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
@@ -381,7 +381,7 @@ Namespace PersonasDSTableAdapters
                 "FROM         entidad e INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                      localidades l ON l.id_localidad = e.id_localidad INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                      provincias p ON p.id_provincia = l.id_provincia LEFT OUTER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
-                "                      familiar f ON e.id_entidad = f.parentesco LEFT OUTER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
+                "                      familiar f ON e.id_entidad = f.id_entidad LEFT OUTER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                      personal pe ON e.id_entidad = pe.id_entidad INNER JOIN" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "                      conveniados co ON co.id_entidad = e.id_entidad" & Global.Microsoft.VisualBasic.ChrW(13) & Global.Microsoft.VisualBasic.ChrW(10) & _ 
                 "WHERE e.nya like ?nom_conv"
