@@ -270,6 +270,7 @@ Public Class ProveedDataSetTests
     Public Sub ProductosStk_InsertFillsQueriesDelete()
         Dim adapter As New ProveedDataSetTableAdapters.productos_stkTableAdapter()
         Dim s = NewStock()
+        Dim s2 = NewStock()
         Try
             ' a second unit of the product, entered through the adapter, moved to the branch
             adapter.Connection.Open() ' last_insert_id() is the session's: Insert and the query share it
@@ -294,9 +295,16 @@ Public Class ProveedDataSetTests
             Dim t As New ProveedDataSet.productos_stkDataTable()
             adapter.FillByIdSuc2(t, s.Suc)
             Assert.Equal(2L, CLng(t.Rows(0)("cant")))
+            ' a unit of the product only at another branch, whose own product's only unit is sold
+            Dim id3 = NewKey()
+            TestDb.Exec("INSERT INTO productos_stk (id, costo, precio, id_prod, vendido, id_prov) VALUES (?p0, 10.5, 20.25, ?p1, 0, ?p2)", id3, s.Prod, s.IdProv)
+            AddMov(s2, id3, "INGRESO", "10:00")
+            TestDb.Exec("UPDATE productos_stk SET vendido = 1 WHERE id = ?p0", s2.Stk)
             t = New ProveedDataSet.productos_stkDataTable()
             adapter.FillByProd_IN_Suc(t, CShort(s.Suc))
-            Assert.Equal(2L, CLng(t.Rows.Cast(Of System.Data.DataRow)().Single(Function(r) Not IsDBNull(r("id_prod")) AndAlso CUInt(r("id_prod")) = CUInt(s.Prod))("Cant")))
+            Assert.Equal(2L, CLng(Rows(Of ProveedDataSet.productos_stkRow)(t).Single(Function(r) r.id_prod = CUInt(s.Prod))("Cant")))
+            Assert.DoesNotContain(Rows(Of ProveedDataSet.productos_stkRow)(t), Function(r) r.id_prod = CUInt(s2.Prod))
+            TestDb.Exec("DELETE FROM productos_stk WHERE id = ?p0", id3)
             Assert.Equal(CType(CUInt(Math.Min(s.Stk, id2)), UInteger?), adapter.PrimerProdScalarQuery(CUInt(s.Prod), CUShort(s.Suc)))
             Assert.Equal(CLng(s.Prod), CLng(adapter.ScalarQueryIdProd(CInt(id2))))
 
@@ -323,6 +331,7 @@ Public Class ProveedDataSetTests
             Assert.Equal(1, adapter.Delete(CInt(id2)))
             Assert.Equal(1L, CLng(TestDb.Exec("SELECT COUNT(*) FROM productos_stk WHERE id_prod = ?p0", s.Prod)))
         Finally
+            Drop(s2)
             Drop(s)
         End Try
     End Sub

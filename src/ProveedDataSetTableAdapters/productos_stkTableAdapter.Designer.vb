@@ -258,8 +258,8 @@ Namespace ProveedDataSetTableAdapters
             Me._commandCollection(4) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(4).Connection = Me.Connection
             Me._commandCollection(4).CommandText = "SELECT     COUNT(ps.id) AS Cant, ps.id, ps.costo, ps.precio, ps.id_prod, ps.vendido"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "FROM         productos p LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "                      productos_stk ps ON ps.id_prod = p.id_prod AND ps.vendido = 0 LEFT OUTER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "FROM         productos p INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "                      productos_stk ps ON ps.id_prod = p.id_prod AND ps.vendido = 0 INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                      movimientos m ON ps.id = m.id AND m.id_suc = ?idsuc"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "GROUP BY p.id_prod"
             Me._commandCollection(4).CommandType = Global.System.Data.CommandType.Text
