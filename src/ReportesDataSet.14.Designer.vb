@@ -54,12 +54,12 @@ Partial Public Class ReportesDataSet
             Me.columnnya.MaxLength = 50
             Me.columndni.AllowDBNull = false
             Me.columntipo_doc.MaxLength = 27
-            Me.columnnro_hab.AllowDBNull = false
+            Me.columnnro_hab.AllowDBNull = true
             Me.columnnro_hab.MaxLength = 60
-            Me.columnpiso.AllowDBNull = false
-            Me.columncamas.AllowDBNull = false
+            Me.columnpiso.AllowDBNull = true
+            Me.columncamas.AllowDBNull = true
             Me.columntel.MaxLength = 15
-            Me.columnid_habitaciones.AllowDBNull = false
+            Me.columnid_habitaciones.AllowDBNull = true
             Me.columncasa_docente.AllowDBNull = false
             Me.columncasa_docente.MaxLength = 34
             Me.columnid_casa.AllowDBNull = false

@@ -105,7 +105,7 @@ Public Class ReportesDataSet2Tests
         Dim r1 = Assert.Single(Rows(Of ReportesDataSet.MayorPorAsociadoRow)(t))
         Assert.Equal(100D, r1.debe)
         Assert.Equal(CUInt(legajo), r1.legajo)
-        Assert.Equal(CStr(dni), r1.dni)
+        Assert.Equal(CStr(dni), r1.dni1)
         Assert.Equal(legProv, r1.proveedor)
         Assert.Equal("C-1", r1.comprobante)
 
@@ -114,7 +114,7 @@ Public Class ReportesDataSet2Tests
         Dim r2 = Assert.Single(Rows(Of ReportesDataSet.MayorPorAsociadoRow)(t))
         Assert.Equal("FANTASIA " & legProv, r2.nya)
         Assert.Equal(CUInt(legProv), r2.legajo)
-        Assert.Equal("30" & legProv, r2.dni)
+        Assert.Equal("30" & legProv, r2.dni1)
         Assert.Equal(30D, r2.haber)
         Assert.True(r2.Isid_op_intNull())
     End Sub
@@ -365,6 +365,7 @@ Public Class ReportesDataSet2Tests
         Dim r1 = Ins("reserva", cols, casa, "RS" & k, e, hab, #2043-11-05#, #2043-11-08#, New Date(2043, 11, 5, 14, 0, 0), New Date(2043, 11, 8, 10, 0, 0), 2, "Normal", 0, 0)
         Ins("reserva", cols, casa, "RC" & k, e, hab, #2043-11-06#, #2043-11-07#, New Date(2043, 11, 6, 14, 0, 0), New Date(2043, 11, 7, 10, 0, 0), 1, "Normal", 0, 1)
         Ins("reserva", cols, casa, "RR" & k, e, hab, #2043-11-07#, #2043-11-09#, New Date(2043, 11, 7, 14, 0, 0), New Date(2043, 11, 9, 10, 0, 0), 3, "Reprogramado del 1/11", 0, 0)
+        Dim rn = Ins("reserva", cols, casa, "RN" & k, e, Nothing, #2043-11-10#, #2043-11-11#, New Date(2043, 11, 10, 14, 0, 0), New Date(2043, 11, 11, 10, 0, 0), 1, "Normal", 0, 1)
         Ins("reserva", cols, casa, "RX" & k, e, hab, #2043-12-07#, #2043-12-09#, New Date(2043, 12, 7, 14, 0, 0), New Date(2043, 12, 9, 10, 0, 0), 3, "Normal", 0, 0)
         Dim ta As New ReportesDataSetTableAdapters.ReservasTableAdapter()
 
@@ -387,13 +388,20 @@ Public Class ReportesDataSet2Tests
 
         t.Clear()
         ta.FillByFEchasCasaCancel(t, CShort(casa), #2043-11-01#, #2043-11-30#)
-        Assert.Equal("RC" & k, Assert.Single(Rows(Of ReportesDataSet.ReservasRow)(t)).comprobante)
+        Dim rc = Rows(Of ReportesDataSet.ReservasRow)(t).OrderBy(Function(x) x.comprobante).ToList()
+        Assert.Equal({"RC" & k, "RN" & k}, rc.Select(Function(x) x.comprobante))
+        Assert.True(rc(1).IsNull(t.nro_habColumn))
+        Assert.Equal(CUShort(casa), rc(1).id_casa)
         t.Clear()
         ta.FillByFechasCasaReprog(t, CInt(casa), #2043-11-01#, #2043-11-30#)
         Assert.Equal(3US, Assert.Single(Rows(Of ReportesDataSet.ReservasRow)(t)).cant_personas)
         t.Clear()
         ta.FillByNroComprobanteReserva(t, "RS" & k)
         Assert.Equal(CUInt(r1), Assert.Single(Rows(Of ReportesDataSet.ReservasRow)(t)).id_turnos)
+        t.Clear()
+        ta.FillByNroComprobanteReserva(t, "RN" & k)
+        Assert.Equal(CUInt(rn), Assert.Single(Rows(Of ReportesDataSet.ReservasRow)(t)).id_turnos)
+        Assert.True(t(0).IsNull(t.id_habitacionesColumn))
         t.Clear()
         ta.FillByReserva(t, CInt(r1))
         Assert.Equal("HUESPED " & k, Assert.Single(Rows(Of ReportesDataSet.ReservasRow)(t)).nya)
@@ -426,7 +434,9 @@ Public Class ReportesDataSet2Tests
     <Fact>
     Public Sub StockReponer_UnsoldStockByBranch()
         Dim s = Suc(), lab = "LAB" & NewKey(), cod = NewKey()
-        Dim reg = VentaMedicamento(s, lab)
+        Dim reg = VentaMedicamento(s, lab), frac = NewKey()
+        Ins("vadem_fraccionados", "nro_registro_frac, nro_registro, nombre, presentacion, unidades", frac, reg, "FRAC", "x1", 8)
+        Ins("stockmedicamentos", "id_suc, id_precio, fecha_ingr, vendido", s, Ins("precio_med", "nro_registro, descuento", frac, 50D), #2043-04-01#, 0)
         Dim prod = Ins("productos", "codigo, descrip, marca", cod, "PROD " & cod, "MARCA")
         For i = 1 To 3
             Dim k = Ins("productos_stk", "id_prod, costo, precio", prod, 7.456D, 10D)
@@ -436,14 +446,19 @@ Public Class ReportesDataSet2Tests
         Ins("movimientos", "id_suc, fecha, hora, estado, id, identif_dep", s, #2043-01-02#, "10:00", "TRANSLADO", moved, 1)
         Dim ta As New ReportesDataSetTableAdapters.StockReponerTableAdapter()
 
-        Dim med = Rows(Of ReportesDataSet.StockReponerRow)(ta.GetData()).Single(Function(r) r.nro_registro = CUInt(reg))
+        Dim all = Rows(Of ReportesDataSet.StockReponerRow)(ta.GetData())
+        Dim med = all.Single(Function(r) r.nro_registro = CUInt(reg))
         Assert.Equal(2L, med.cant)
         Assert.Equal(100D, med.costo)
         Assert.Equal("MEDICAMENTO", med.categ)
         Assert.Equal("MED  x10", med.descrip)
+        Dim fr = all.Single(Function(r) r.nro_registro = CUInt(frac))
+        Assert.Equal(1L, fr.cant)
+        Assert.Equal(12.5D, fr.costo)
+        Assert.Equal("FRAC  x1", fr.descrip)
 
         Dim bySuc = Rows(Of ReportesDataSet.StockReponerRow)(ta.GetDataBySuc(s))
-        Assert.Equal(2, bySuc.Count)
+        Assert.Equal(3, bySuc.Count)
         Dim p = bySuc.Single(Function(r) r.categ = "PRODUCTO")
         Assert.Equal(CUInt(prod), p.nro_registro)
         Assert.Equal(3L, p.cant)
@@ -453,10 +468,10 @@ Public Class ReportesDataSet2Tests
 
         Dim t As New ReportesDataSet.StockReponerDataTable()
         ta.FillBySuc(t, s)
-        Assert.Equal(2, t.Count)
+        Assert.Equal(3, t.Count)
         t.Clear()
         ta.FillBySucCant(t, s, 2D)
-        Assert.Equal("MEDICAMENTO", Assert.Single(Rows(Of ReportesDataSet.StockReponerRow)(t)).categ)
+        Assert.Equal({CUInt(reg), CUInt(frac)}.OrderBy(Function(n) n), Rows(Of ReportesDataSet.StockReponerRow)(t).Select(Function(r) r.nro_registro).OrderBy(Function(n) n))
     End Sub
 
     <Fact>
@@ -547,9 +562,6 @@ Public Class ReportesDataSet2Tests
         Diario(s, 11320001, eA, #2043-06-15#, 500D, 0D, "0042-00000888") ' no invoice: not a sale
         SetDiario(Diario(s, 11320001, eA, #2043-06-15#, 600D, 0D, "0042-00000999"), "id_factura", fA) ' no sale detail
         Dim ta As New ReportesDataSetTableAdapters.VentasTableAdapter()
-
-        Dim all As New ReportesDataSet.VentasDataTable()
-        ta.Fill(all)
 
         Dim t As New ReportesDataSet.VentasDataTable()
         ta.FillByFechas(t, #2043-06-15#, #2043-06-15#)

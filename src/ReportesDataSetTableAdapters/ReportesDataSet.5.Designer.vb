@@ -376,7 +376,7 @@ Namespace ReportesDataSetTableAdapters
             Me._commandCollection(2).Connection = Me.Connection
             Me._commandCollection(2).CommandText = "SELECT     comprobante,r.hora_entrada, r.hora_salida, r.cant_personas, e.nya, e.dni,"& _ 
                 " e.tipo_doc, h.nro_hab, h.piso, h.camas, "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      c.nombre as casa_do"& _ 
-                "cente, c.tel, r.id_habitaciones, h.id_casa, r.id_turnos, r.fecha_entrada, r.fecha"& _ 
+                "cente, c.tel, r.id_habitaciones, r.id_casa, r.id_turnos, r.fecha_entrada, r.fecha"& _ 
                 "_salida"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM         reserva r JOIN entidad e ON r.id_entidad = e.id_enti"& _ 
                 "dad"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&Global.Microsoft.VisualBasic.ChrW(9)&Global.Microsoft.VisualBasic.ChrW(9)&"  JOIN casa_docente c ON c.id_casa = r.id_casa"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"    "& _ 
                 "              LEFT JOIN habitaciones h ON h.id_habitaciones=r.id_habitacion"& _ 

@@ -102,7 +102,7 @@ Namespace ReportesDataSetTableAdapters
             tableMapping.ColumnMappings.Add("legajo", "legajo")
             tableMapping.ColumnMappings.Add("comprobante", "comprobante")
             tableMapping.ColumnMappings.Add("proveedor", "proveedor")
-            tableMapping.ColumnMappings.Add("dni", "dni")
+            tableMapping.ColumnMappings.Add("dni", "dni1")
             Me._adapter.TableMappings.Add(tableMapping)
         End Sub
         

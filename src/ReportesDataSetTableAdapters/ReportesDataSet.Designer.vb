@@ -120,7 +120,7 @@ Namespace ReportesDataSetTableAdapters
                 "                          (SELECT     nro_registro, precio, CONCAT(nombre, '  ', presentacion) AS descrip"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                            FROM          vademecum v"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                            UNION"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "                            SELECT     vadem_fraccionados.nro_registro, vademecum.precio / vadem_fraccionados.unidades AS precio, CONCAT(vadem_fraccionados.nombre,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "                            SELECT     vadem_fraccionados.nro_registro_frac, vademecum.precio / vadem_fraccionados.unidades AS precio, CONCAT(vadem_fraccionados.nombre,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                                                  '  ', vadem_fraccionados.presentacion) AS descrip"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                            FROM         vademecum INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                                                  vadem_fraccionados ON vadem_fraccionados.nro_registro = vademecum.nro_registro) t1 ON"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
@@ -151,7 +151,7 @@ Namespace ReportesDataSetTableAdapters
                 "                          (SELECT     nro_registro, precio, CONCAT(nombre, '  ', presentacion) AS descrip"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                            FROM          vademecum v"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                            UNION"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "                            SELECT     vadem_fraccionados.nro_registro, vademecum.precio / vadem_fraccionados.unidades AS precio, CONCAT(vadem_fraccionados.nombre,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "                            SELECT     vadem_fraccionados.nro_registro_frac, vademecum.precio / vadem_fraccionados.unidades AS precio, CONCAT(vadem_fraccionados.nombre,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                                                  '  ', vadem_fraccionados.presentacion) AS descrip"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                            FROM         vademecum INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                                                  vadem_fraccionados ON vadem_fraccionados.nro_registro = vademecum.nro_registro) t1 ON"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
@@ -189,7 +189,7 @@ Namespace ReportesDataSetTableAdapters
                 "                          (SELECT     nro_registro, precio, CONCAT(nombre, '  ', presentacion) AS descrip"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                            FROM          vademecum v"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                            UNION"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "                            SELECT     vadem_fraccionados.nro_registro, vademecum.precio / vadem_fraccionados.unidades AS precio, CONCAT(vadem_fraccionados.nombre,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "                            SELECT     vadem_fraccionados.nro_registro_frac, vademecum.precio / vadem_fraccionados.unidades AS precio, CONCAT(vadem_fraccionados.nombre,"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                                                  '  ', vadem_fraccionados.presentacion) AS descrip"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                            FROM         vademecum INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                                                  vadem_fraccionados ON vadem_fraccionados.nro_registro = vademecum.nro_registro) t1 ON"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
