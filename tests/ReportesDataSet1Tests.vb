@@ -545,7 +545,7 @@ Public Class ReportesDataSet1Tests
         Dim suc = Me.Suc()
         Dim reg = NewKey()
         Row("vademecum", "nro_registro", reg, "nombre", "J12 IBUPROFENO", "presentacion", "400 MG X 10", "laboratorio", "LAB",
-            "precio", 100D, "fecha", #10/1/2042#, "unidades", 10)
+            "precio", 100D, "fecha", #6/1/2042#, "unidades", 10)
         Dim pm = Row("precio_med", "id_precio", Nothing, "nro_registro", reg, "bonificacion", 10D)
         Dim stock = {Row("stockmedicamentos", "id_stock_med", Nothing, "id_precio", pm, "id_suc", suc, "fecha_ingr", #10/2/2042#),
                      Row("stockmedicamentos", "id_stock_med", Nothing, "id_precio", pm, "id_suc", suc, "fecha_ingr", #10/2/2042#)}
@@ -564,6 +564,8 @@ Public Class ReportesDataSet1Tests
             Assert.Equal({90D, 90D}, t.Cast(Of ReportesDataSet.FichaMedicamentoRow)().Select(Function(x) x.precio))
             Assert.Equal({"", n}, t.Cast(Of ReportesDataSet.FichaMedicamentoRow)().Select(Function(x) x.nro_factura))
         Next
+        adapter.FillByRegistroFechas(t, CInt(suc), reg, #6/1/2042#, #6/30/2042#)
+        Assert.Empty(t)
         Assert.Equal(2, adapter.GetData(CInt(suc), reg).Count)
     End Sub
 

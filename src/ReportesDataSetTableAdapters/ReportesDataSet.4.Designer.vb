@@ -180,7 +180,7 @@ FROM         (SELECT     v.nro_registro, troquel, nombre, presentacion, monto_io
                                                                                          ) t1 
 INNER JOIN precio_med pm ON pm.nro_registro = t1.nro_registro 
 INNER JOIN stockmedicamentos sm ON sm.id_precio = pm.id_precio
-WHERE sm.id_suc = ?suc and pm.nro_registro=?registro and fecha between ?fdesde and ?fhasta
+WHERE sm.id_suc = ?suc and pm.nro_registro=?registro and sm.fecha_ingr between ?fdesde and ?fhasta
 GROUP BY fecha_ingr)
 union
 (SELECT      'Venta',fecha,COUNT(*) AS cant,ln.descripcion, (ln.precio_u * ln.cant),pm.nro_registro,nro_factura
