@@ -581,6 +581,18 @@ Public Class ReportesDataSet2Tests
         t.Clear()
         ta.FillByFechasSucursal(t, #2043-06-01#, #2043-06-30#, s)
         Assert.Equal({"A", "C"}, Rows(Of ReportesDataSet.VentasRow)(t).OrderBy(Function(r) r.comprobante).Select(Function(r) r.tipofact))
+
+        ' Fill is the designer's fixed query: invoice 271552 at branch 1.
+        Ins("sucursales", "id_suc, sucursal", 1, "SUC 1")
+        Ins("facturas", "id_factura, " & fcols, 271552, "0001-271552", "B", #2043-06-15#, "CF", "CONTADO", eA, "VENTA")
+        Dim l1 = Diario(1, 11320001, eA, #2043-06-15#, 45D, 0D, "0001-00271552")
+        SetDiario(l1, "id_factura", 271552)
+        SetDiario(l1, "id_detalle", 17)
+        t.Clear()
+        ta.Fill(t)
+        Dim r1 = Assert.Single(Rows(Of ReportesDataSet.VentasRow)(t))
+        Assert.Equal({"VENTA A " & dniA, "SUC 1"}, {r1.nya, r1.sucursal})
+        Assert.Equal(45D, r1.total)
     End Sub
 
     <Fact>
