@@ -178,9 +178,10 @@ Public Class AyEcoDSTests
         Dim adapter As New AyEcoDSTableAdapters.AyEconAsientoTableAdapter()
         Dim tipo = NewTipo("Asiento j67 " & NewKey(), 11300011, 41300011)
         Dim ayuda = NewAyuda(1, #2037-07-08#, tipo, 2400D, Nothing)
+        Dim otra = NewAyuda(1, #2037-07-09#, tipo, 900D, Nothing)   ' another loan of the same type
         Try
             Dim table As New AyEcoDS.AyEconAsientoDataTable()
-            Assert.Equal(1, adapter.FillByIdAyEcon(table, CUInt(tipo)))
+            Assert.Equal(1, adapter.FillByIdAyEcon(table, ayuda))
             Dim row = table.Single()
             Assert.Equal(11300011UI, row.cuenta_c)
             Assert.Equal(41300011UI, row.cuenta_i)
@@ -192,7 +193,7 @@ Public Class AyEcoDSTests
             Assert.Equal(#2037-07-08#, row.fecha_p)
             Assert.Contains(adapter.GetData(), Function(r) r.cuenta_c = 11300011UI AndAlso r.fecha_p = #2037-07-08#)
         Finally
-            TestDb.Exec("DELETE FROM ayu_econo WHERE id_ayu_eco = ?p0", ayuda)
+            TestDb.Exec("DELETE FROM ayu_econo WHERE id_ayu_eco IN (?p0, ?p1)", ayuda, otra)
             TestDb.Exec("DELETE FROM t_ayu_eco WHERE id_t_ayu_eco = ?p0", tipo)
         End Try
     End Sub

@@ -590,7 +590,7 @@ Namespace AyEcoDSTableAdapters
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT t.cuenta_c, t.cuenta_i, a.nro_cuota, a.importe, t.porc_int_saldo, t.porc_seg"& _ 
                 "_vida, t.descuenta, a.fecha_p from ayu_econo a"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"join t_ayu_eco t on t.id_"& _ 
-                "t_ayu_eco=a.id_t_ayu_eco"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"where a.id_t_ayu_eco=?IdAyuE"& _ 
+                "t_ayu_eco=a.id_t_ayu_eco"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"where a.id_ayu_eco=?IdAyuE"& _ 
                 "con"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.MySql.Data.MySqlClient.MySqlParameter = New Global.MySql.Data.MySqlClient.MySqlParameter()
@@ -598,7 +598,7 @@ Namespace AyEcoDSTableAdapters
             param.DbType = Global.System.Data.DbType.UInt32
             param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.UInt32
             param.IsNullable = true
-            param.SourceColumn = "id_t_ayu_eco"
+            param.SourceColumn = "id_ayu_eco"
             Me._commandCollection(1).Parameters.Add(param)
         End Sub
         
