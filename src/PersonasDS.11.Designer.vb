@@ -333,7 +333,6 @@ Partial Public Class PersonasDS
             Me.columnnya.AllowDBNull = false
             Me.columnnya.MaxLength = 50
             Me.columnestcivil.MaxLength = 21
-            Me.columnsexo.AllowDBNull = false
             Me.columnsexo.MaxLength = 27
             Me.columndom.MaxLength = 57
             Me.columntelefono.MaxLength = 150

@@ -101,7 +101,6 @@ Partial Public Class PersonasDS
             MyBase.Columns.Add(Me.columnidenticonvenio)
             Me.columnnombre.AllowDBNull = false
             Me.columnnombre.MaxLength = 50
-            Me.columnsexo.AllowDBNull = false
             Me.columnsexo.MaxLength = 27
             Me.columndom.MaxLength = 57
             Me.columntelefono.MaxLength = 150

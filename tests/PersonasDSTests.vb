@@ -243,6 +243,11 @@ Public Class PersonasDSTests
         Assert.Equal(0, adapter.FillByNombreJur2(t, fn, cat))
         Assert.Equal(0, adapter.FillByProv2(t, nya, cat))
         Assert.Equal(1, adapter.FillByLegajo(t, CInt(legajo)))
+
+        ' A supplier that is a firm has no sexo; it is listed all the same.
+        TestDb.Exec("UPDATE entidad SET sexo = NULL WHERE id_entidad = ?p0", s.Ent)
+        Assert.Equal(1, adapter.FillByLegajo(t, CInt(legajo)))
+        Assert.True(t(0).IsNull("sexo"))
     End Sub
 
     <Fact>
@@ -388,6 +393,10 @@ Public Class PersonasDSTests
         ' One who is no staff is not listed.
         Person(nya & "x", NewDni(), loc)
         Assert.Equal(1, adapter.FillByNombre(t, nya & "%"))
+        ' Staff entered without sexo are listed all the same.
+        TestDb.Exec("UPDATE entidad SET sexo = NULL WHERE id_entidad = ?p0", ent)
+        Assert.Equal(1, adapter.FillByDNI(t, CInt(dni)))
+        Assert.True(t(0).IsNull("sexo"))
     End Sub
 
     <Fact>
@@ -449,6 +458,10 @@ Public Class PersonasDSTests
         Assert.Equal(1, adapter.FillByNombre(t, nya & "%"))
         Assert.Contains(adapter.GetData().Cast(Of PersonasDS.VistaConveniadosRow)(), Function(x) x.id_conveniado = co)
         Assert.Equal(empresa, adapter.ScalarEntiXconveniado(CShort(conv)).Value)
+        ' A member entered without sexo is found all the same.
+        TestDb.Exec("UPDATE entidad SET sexo = NULL WHERE id_entidad = ?p0", afiliado)
+        Assert.Equal(1, adapter.FillByDNI(t, CInt(dni)))
+        Assert.True(t(0).IsNull("sexo"))
 
         ' A blocked agreement's members are not found.
         TestDb.Exec("UPDATE convenio SET bloqueado = 1 WHERE id_convenio = ?p0", conv)
