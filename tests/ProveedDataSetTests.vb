@@ -311,6 +311,9 @@ Public Class ProveedDataSetTests
             ' the unit moved out (TRANSLADO) leaves the branch's stock
             AddMov(s, CInt(id2), "TRANSLADO", "12:00")
             Assert.Equal({CUInt(s.Stk)}, ids(Sub(x) adapter.FillByProd_In_Suc_Idprod(x, CShort(s.Suc), s.Prod)))
+            ' received, then sent on again: still one row for the unit
+            AddMov(s, CInt(id2), "RECIBIDO", "13:00")
+            AddMov(s, CInt(id2), "TRANSLADO", "14:00")
             Assert.Equal({id2}, ids(Sub(x) adapter.FillByProd_Translado(x, s.Prod)))
             Assert.Equal({id2}, ids(Sub(x) adapter.FillByTranslado(x)))
 
@@ -418,7 +421,9 @@ Public Class ProveedDataSetTests
         Dim s = NewStock()
         Dim remId = NewKey()
         Try
-            TestDb.Exec("INSERT INTO remito (id_remito, num_remito, fecha, entregado, identif_dep, destino, id_suc) VALUES (?p0, 'R-2040', '2040-02-03', 0, ?p1, ?p2, ?p3)", remId, s.Dep, s.Dep, s.Suc)
+            ' the branch has a second depot, from which the remito is sent
+            Dim dep2 = NewId("INSERT INTO depositos (descripcion, id_suc) VALUES ('J10 Dep2', ?p0)", s.Suc)
+            TestDb.Exec("INSERT INTO remito (id_remito, num_remito, fecha, entregado, identif_dep, destino, id_suc) VALUES (?p0, 'R-2040', '2040-02-03', 0, ?p1, ?p2, ?p3)", remId, dep2, s.Dep, s.Suc)
             TestDb.Exec("INSERT INTO remito_linea (id_remito, descripcion, id) VALUES (?p0, 'uno', 1), (?p0, 'uno', 2), (?p0, 'dos', 3)", remId)
             Dim adapter As New ProveedDataSetTableAdapters.rpt_remitoTableAdapter()
             Dim h = adapter.GetData().Cast(Of ProveedDataSet.rpt_remitoRow)().Single(Function(r) r.id_remito = CUInt(remId))
@@ -426,7 +431,7 @@ Public Class ProveedDataSetTests
             Assert.Equal(#2040-02-03#, h.fecha)
             Assert.Equal("J10 Suc " & s.Prod, h.sucursal)
             Assert.Equal("Calle 1", h.direccion)
-            Assert.Equal("J10 Dep", h.deposito)
+            Assert.Equal("J10 Dep2", h.deposito)
             Dim t As New ProveedDataSet.rpt_remitoDataTable()
             Assert.Equal(1, adapter.FillByTransladoSuc(t, CUShort(s.Dep)))
             TestDb.Exec("UPDATE remito SET entregado = 1 WHERE id_remito = ?p0", remId)

@@ -118,7 +118,7 @@ Namespace ProveedDataSetTableAdapters
                 "      depositos.descripcion AS deposito"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"FROM         "& _ 
                 "depositos INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                      sucursales ON "& _ 
                 "depositos.id_suc = sucursales.id_suc INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&"                 "& _ 
-                "     remito ON sucursales.id_suc = remito.id_suc"
+                "     remito ON depositos.identif_dep = remito.identif_dep"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
