@@ -423,23 +423,24 @@ Public Class ReportesDataSet1Tests
         Dim cobrar = Cuenta("J12 SUBSIDIOS A COBRAR", 11320000)
         Dim tipo = Row("tipos_subsidios", "id_tipo_sub", Nothing, "descripcion", "J12 NACIMIENTO", "importe", 500D,
                        "id_cuentas", Cuenta("J12 SUBSIDIO NACIMIENTO", 0, cobrar))
-        Dim socios As New List(Of Long)
-        For Each pago In {200D, 300D}
-            Dim socio = Ent("J12 PADRE"), hijo = Ent("J12 BEBE")
-            socios.Add(socio)
+        Dim socios As New List(Of Long) From {Ent("J12 PADRE"), Ent("J12 PADRE")}
+        ' The first member has two children, each with a subsidy of its own on the same account: one pending, one paid.
+        For Each b In {(socios(0), "J12 BEBE", 200D), (socios(1), "J12 BEBE", 300D), (socios(0), "J12 BEBA", 300D)}
+            Dim socio = b.Item1, hijo = Ent(b.Item2)
             Row("familiar", "id_entidad", hijo, "parentesco", socio, "tip_parentesco", "HIJO")
             Dim s = Row("subsidios", "id_subsidios", Nothing, "fecha_presentacion", #9/5/2042#, "observaciones", "J12", "id_tipo_sub", tipo,
                         "id_entidad", hijo, "parentesco", socio)
             Diario(suc, cobrar, socio, #9/5/2042#, 300D, 0D, "id_subsidios", s)
-            Diario(suc, cobrar, socio, #9/6/2042#, 0D, pago, "id_subsidios", s)
+            Diario(suc, cobrar, socio, #9/6/2042#, 0D, b.Item3, "id_subsidios", s)
         Next
+        Dim todos = socios.Append(socios(0)).OrderBy(Function(x) x).ToList()
         Dim adapter As New ReportesDataSetTableAdapters.EstadoSubsidiosTableAdapter()
         Dim t As New ReportesDataSet.EstadoSubsidiosDataTable()
         Dim mine = Function() t.Cast(Of ReportesDataSet.EstadoSubsidiosRow)().Where(Function(x) socios.Contains(x.dni)).Select(Function(x) CLng(x.dni)).OrderBy(Function(x) x).ToList()
 
         adapter.FillByFechas(t, #9/1/2042#, #9/30/2042#)
-        Assert.Equal(socios.OrderBy(Function(x) x), mine())
-        Dim r = t.Cast(Of ReportesDataSet.EstadoSubsidiosRow)().Single(Function(x) x.dni = socios(0))
+        Assert.Equal(todos, mine())
+        Dim r = t.Cast(Of ReportesDataSet.EstadoSubsidiosRow)().Single(Function(x) x.dni = socios(0) AndAlso x.beneficiario = "J12 BEBE")
         Assert.Equal("J12 PADRE", r.asociado)
         Assert.Equal("HIJO", r.tip_parentesco)
         Assert.Equal("J12 BEBE", r.beneficiario)
@@ -450,12 +451,13 @@ Public Class ReportesDataSet1Tests
         Assert.Equal("J12", r.observaciones)
         adapter.FillByFechas_Pendientes(t, #9/1/2042#, #9/30/2042#)
         Assert.Equal({socios(0)}, mine())
+        Assert.Equal(300D, t.Cast(Of ReportesDataSet.EstadoSubsidiosRow)().Single(Function(x) x.dni = socios(0)).debe)
         adapter.FillByFechasPagado(t, #9/1/2042#, #9/30/2042#)
-        Assert.Equal({socios(1)}, mine())
+        Assert.Equal(socios.OrderBy(Function(x) x), mine())
         adapter.FillByFechas(t, #10/1/2042#, #10/30/2042#)
         Assert.Empty(mine())
         adapter.Fill(t)
-        Assert.Equal(socios.OrderBy(Function(x) x), mine())
+        Assert.Equal(todos, mine())
     End Sub
 
     <Fact>

@@ -390,7 +390,7 @@ join entidad e on e.id_entidad=l.id_entidad
 join entidad e2 on e2.id_entidad=s.id_entidad
 join familiar f on f.parentesco=e.id_entidad and f.id_entidad =e2.id_entidad
 where l.id_cuentas in (select acobrar from tipos_subsidios t join cuentas c on c.id_cuentas=t.id_cuentas)
-group by e.id_entidad,l.id_cuentas) as t1
+group by e.id_entidad,l.id_cuentas,s.id_subsidios) as t1
 "
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.MySql.Data.MySqlClient.MySqlCommand()
@@ -404,7 +404,7 @@ join entidad e on e.id_entidad=l.id_entidad
 join entidad e2 on e2.id_entidad=s.id_entidad
 join familiar f on f.parentesco=e.id_entidad and f.id_entidad =e2.id_entidad
 where l.id_cuentas in (select acobrar from tipos_subsidios t join cuentas c on c.id_cuentas=t.id_cuentas)
-group by e.id_entidad,l.id_cuentas) as t1
+group by e.id_entidad,l.id_cuentas,s.id_subsidios) as t1
 where fecha_presentacion between ?fdesde and ?fhasta"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.MySql.Data.MySqlClient.MySqlParameter = New Global.MySql.Data.MySqlClient.MySqlParameter()
@@ -430,7 +430,7 @@ join entidad e on e.id_entidad=l.id_entidad
 join entidad e2 on e2.id_entidad=s.id_entidad
 join familiar f on f.parentesco=e.id_entidad and f.id_entidad =e2.id_entidad
 where l.id_cuentas in (select acobrar from tipos_subsidios t join cuentas c on c.id_cuentas=t.id_cuentas)
-group by e.id_entidad,l.id_cuentas) as t1
+group by e.id_entidad,l.id_cuentas,s.id_subsidios) as t1
 where fecha_presentacion between ?fdesde and ?fhasata and (debe-haber) <> 0"
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
@@ -456,7 +456,7 @@ join entidad e on e.id_entidad=l.id_entidad
 join entidad e2 on e2.id_entidad=s.id_entidad
 join familiar f on f.parentesco=e.id_entidad and f.id_entidad =e2.id_entidad
 where l.id_cuentas in (select acobrar from tipos_subsidios t join cuentas c on c.id_cuentas=t.id_cuentas) AND  fecha_presentacion between ?fdesde AND ?fhasta
-group by e.id_entidad,l.id_cuentas) as t1
+group by e.id_entidad,l.id_cuentas,s.id_subsidios) as t1
 where (debe-haber) = 0"
             Me._commandCollection(3).CommandType = Global.System.Data.CommandType.Text
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
