@@ -433,21 +433,22 @@ Public Class ReportesDataSet2Tests
 
     <Fact>
     Public Sub StockReponer_UnsoldStockByBranch()
-        Dim s = Suc(), lab = "LAB" & NewKey(), cod = NewKey()
+        Dim s = Suc(), s2 = Suc(), lab = "LAB" & NewKey(), cod = NewKey()
         Dim reg = VentaMedicamento(s, lab), frac = NewKey()
+        Ins("stockmedicamentos", "id_suc, id_precio, fecha_ingr, vendido", s2, TestDb.Exec("SELECT id_precio FROM precio_med WHERE nro_registro = ?p0", reg), #2043-04-01#, 0)
         Ins("vadem_fraccionados", "nro_registro_frac, nro_registro, nombre, presentacion, unidades", frac, reg, "FRAC", "x1", 8)
         Ins("stockmedicamentos", "id_suc, id_precio, fecha_ingr, vendido", s, Ins("precio_med", "nro_registro, descuento", frac, 50D), #2043-04-01#, 0)
         Dim prod = Ins("productos", "codigo, descrip, marca", cod, "PROD " & cod, "MARCA")
-        For i = 1 To 3
+        For i = 1 To 4 ' the fourth unit is at the other branch
             Dim k = Ins("productos_stk", "id_prod, costo, precio", prod, 7.456D, 10D)
-            Ins("movimientos", "id_suc, fecha, hora, estado, id, identif_dep", s, #2043-01-02#, "10:00", "INGRESO", k, 1)
+            Ins("movimientos", "id_suc, fecha, hora, estado, id, identif_dep", If(i < 4, s, s2), #2043-01-02#, "10:00", "INGRESO", k, 1)
         Next
         Dim moved = Ins("productos_stk", "id_prod, costo, precio", prod, 7.456D, 10D)
         Ins("movimientos", "id_suc, fecha, hora, estado, id, identif_dep", s, #2043-01-02#, "10:00", "TRANSLADO", moved, 1)
         Dim ta As New ReportesDataSetTableAdapters.StockReponerTableAdapter()
 
         Dim all = Rows(Of ReportesDataSet.StockReponerRow)(ta.GetData())
-        Dim med = all.Single(Function(r) r.nro_registro = CUInt(reg))
+        Dim med = all.Single(Function(r) r.nro_registro = CUInt(reg) AndAlso r.id_suc = CUShort(s))
         Assert.Equal(2L, med.cant)
         Assert.Equal(100D, med.costo)
         Assert.Equal("MEDICAMENTO", med.categ)
@@ -465,6 +466,8 @@ Public Class ReportesDataSet2Tests
         Assert.Equal(7.46D, p.costo)
         Assert.Equal("PROD " & cod & " - MARCA", p.descrip)
         Assert.Equal(CUShort(s), p.id_suc)
+        Dim other = Rows(Of ReportesDataSet.StockReponerRow)(ta.GetDataBySuc(s2))
+        Assert.Equal({1L, 1L}, {other.Single(Function(r) r.categ = "MEDICAMENTO").cant, other.Single(Function(r) r.categ = "PRODUCTO").cant})
 
         Dim t As New ReportesDataSet.StockReponerDataTable()
         ta.FillBySuc(t, s)
