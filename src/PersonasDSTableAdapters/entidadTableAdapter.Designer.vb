@@ -347,7 +347,7 @@ Namespace PersonasDSTableAdapters
             param.ParameterName = "?foto"
             param.DbType = Global.System.Data.DbType.Binary
             param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.LongBlob
-            param.Size = 1024
+            param.Size = 0
             param.IsNullable = true
             param.SourceColumn = "foto"
             Me._adapter.UpdateCommand.Parameters.Add(param)
