@@ -290,6 +290,17 @@ Public Class PersonasDSTests
         Finally
             TestDb.Exec("DELETE FROM proveedores WHERE id_prov = ?p0", id)
         End Try
+
+        ' On a closed connection Insert opens and closes its own session: the new id still comes back after another insert.
+        Dim legajo2 = CUInt(NewKey())
+        Assert.Equal(1, adapter.Insert(fn, "IN", legajo2, "No", "1", Nothing, 0UL, ent, iva))
+        Dim id2 = CInt(TestDb.Exec("SELECT id_prov FROM proveedores WHERE legajo_prov = ?p0", legajo2))
+        Try
+            Town()
+            Assert.Equal(id2, CInt(adapter.LastInsertIdScalarQuery()))
+        Finally
+            TestDb.Exec("DELETE FROM proveedores WHERE id_prov = ?p0", id2)
+        End Try
     End Sub
 
     <Fact>
