@@ -357,8 +357,8 @@ Namespace ReportesDataSetTableAdapters
             Me._commandCollection(0).CommandText = "select descripcion,nya,dni,cuota,nro_cuotas,11320005 as cuentacap,sum(capital) as c"& _ 
                 "apital,11320006 as cuentaint,sum(interes) as interes,sum(total) as total,vencim"& _ 
                 "iento,sucursal,comprobante,dni as proveedor, fecha, 'A' as estado from("&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                " select fnombre AS descripcion,nya,dni,cuota,nro_cuotas,11320005 as capital,1132"& _ 
-                "0006 as interes,(debe-haber) as total,vencimiento,sucursal,comprobante, fecha   "& _ 
+                " select fnombre AS descripcion,nya,dni,cuota,nro_cuotas,if(l.id_cuentas=11320005,debe-haber,0) as capital,"& _ 
+                "if(l.id_cuentas=11320006,debe-haber,0) as interes,(debe-haber) as total,vencimiento,sucursal,comprobante, fecha   "& _ 
                 "from libro_diario l"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&" join entidad e on e.id_entidad=l.id_entidad"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&" join sucursales s o"& _ 
                 "n s.id_suc=l.id_suc"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&" join proveedores p on p.legajo_prov=l.proveedor"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)&" where l.v"& _ 
                 "encimiento between  '2008-06-23  04:25:12' AND '2008-08-23  04:25:12' and (id_cu"& _ 
