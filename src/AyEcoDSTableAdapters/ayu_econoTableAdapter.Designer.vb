@@ -24,6 +24,8 @@ Namespace AyEcoDSTableAdapters
         
         Private _clearBeforeFill As Boolean
         
+        Private _lastInsertId As Object
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
@@ -256,6 +258,7 @@ Namespace AyEcoDSTableAdapters
             End If
             Try 
                 Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
+                Me._lastInsertId = New Global.MySql.Data.MySqlClient.MySqlCommand(Me.CommandCollection(1).CommandText, Me.Adapter.InsertCommand.Connection).ExecuteScalar
                 Return returnValue
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
@@ -275,7 +278,11 @@ Namespace AyEcoDSTableAdapters
             End If
             Dim returnValue As Object
             Try 
-                returnValue = command.ExecuteScalar
+                If ((previousConnectionState = Global.System.Data.ConnectionState.Closed) AndAlso (Not (Me._lastInsertId) Is Nothing)) Then
+                    returnValue = Me._lastInsertId
+                Else
+                    returnValue = command.ExecuteScalar
+                End If
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
                     command.Connection.Close

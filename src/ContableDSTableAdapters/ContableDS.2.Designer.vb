@@ -218,6 +218,8 @@ Namespace ContableDSTableAdapters
         
         Private _clearBeforeFill As Boolean
         
+        Private _lastInsertId As Object
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
@@ -500,6 +502,7 @@ Namespace ContableDSTableAdapters
             End If
             Try 
                 Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
+                Me._lastInsertId = New Global.MySql.Data.MySqlClient.MySqlCommand(Me.CommandCollection(3).CommandText, Me.Adapter.InsertCommand.Connection).ExecuteScalar
                 Return returnValue
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
@@ -519,7 +522,11 @@ Namespace ContableDSTableAdapters
             End If
             Dim returnValue As Object
             Try 
-                returnValue = command.ExecuteScalar
+                If ((previousConnectionState = Global.System.Data.ConnectionState.Closed) AndAlso (Not (Me._lastInsertId) Is Nothing)) Then
+                    returnValue = Me._lastInsertId
+                Else
+                    returnValue = command.ExecuteScalar
+                End If
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
                     command.Connection.Close

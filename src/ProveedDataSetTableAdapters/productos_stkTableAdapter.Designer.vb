@@ -24,6 +24,8 @@ Namespace ProveedDataSetTableAdapters
         
         Private _clearBeforeFill As Boolean
         
+        Private _lastInsertId As Object
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
@@ -707,6 +709,7 @@ Namespace ProveedDataSetTableAdapters
             End If
             Try 
                 Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
+                Me._lastInsertId = New Global.MySql.Data.MySqlClient.MySqlCommand(Me.CommandCollection(11).CommandText, Me.Adapter.InsertCommand.Connection).ExecuteScalar
                 Return returnValue
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
@@ -747,7 +750,11 @@ Namespace ProveedDataSetTableAdapters
             End If
             Dim returnValue As Object
             Try 
-                returnValue = command.ExecuteScalar
+                If ((previousConnectionState = Global.System.Data.ConnectionState.Closed) AndAlso (Not (Me._lastInsertId) Is Nothing)) Then
+                    returnValue = Me._lastInsertId
+                Else
+                    returnValue = command.ExecuteScalar
+                End If
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
                     command.Connection.Close

@@ -21,6 +21,8 @@ Namespace SubsidiosDSTableAdapters
         
         Private _clearBeforeFill As Boolean
         
+        Private _lastInsertId As Object
+        
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
@@ -289,6 +291,7 @@ Namespace SubsidiosDSTableAdapters
             End If
             Try 
                 Dim returnValue As Integer = Me.Adapter.InsertCommand.ExecuteNonQuery
+                Me._lastInsertId = New Global.MySql.Data.MySqlClient.MySqlCommand(Me.CommandCollection(1).CommandText, Me.Adapter.InsertCommand.Connection).ExecuteScalar
                 Return returnValue
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
@@ -339,7 +342,11 @@ Namespace SubsidiosDSTableAdapters
             End If
             Dim returnValue As Object
             Try 
-                returnValue = command.ExecuteScalar
+                If ((previousConnectionState = Global.System.Data.ConnectionState.Closed) AndAlso (Not (Me._lastInsertId) Is Nothing)) Then
+                    returnValue = Me._lastInsertId
+                Else
+                    returnValue = command.ExecuteScalar
+                End If
             Finally
                 If (previousConnectionState = Global.System.Data.ConnectionState.Closed) Then
                     command.Connection.Close
