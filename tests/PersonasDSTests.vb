@@ -37,14 +37,15 @@ Public Class PersonasDSTests
         Return CUInt(10000000 + NewKey() Mod 90000000)
     End Function
 
-    Private Shared Function Tag() As String
+    ' A name of the test's own.
+    Private Shared Function NewName() As String
         Return "j9" & NewKey()
     End Function
 
     <Fact>
     Public Sub Entidad_InsertFillScalarsUpdateDelete()
         Dim adapter As New PersonasDSTableAdapters.entidadTableAdapter()
-        Dim loc = Town(), dni = NewDni(), nya = Tag(), cuil = "20-" & dni & "-7"
+        Dim loc = Town(), dni = NewDni(), nya = NewName(), cuil = "20-" & dni & "-7"
         Dim id As UInteger
         adapter.Connection.Open()
         Try
@@ -103,8 +104,8 @@ Public Class PersonasDSTests
     Public Sub Entidad_DniIsUnique()
         Dim adapter As New PersonasDSTableAdapters.entidadTableAdapter()
         Dim loc = Town(), dni = NewDni()
-        Person(Tag(), dni, loc)
-        Assert.Throws(Of MySqlException)(Function() adapter.Insert(Nothing, Tag(), Nothing, Nothing, Nothing, Nothing, Nothing, dni, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, loc))
+        Person(NewName(), dni, loc)
+        Assert.Throws(Of MySqlException)(Function() adapter.Insert(Nothing, NewName(), Nothing, Nothing, Nothing, Nothing, Nothing, dni, Nothing, Nothing, Nothing, Nothing, Nothing, Nothing, loc))
     End Sub
 
     ' A member (socio) of a category of the test's own; returns id_entidad.
@@ -118,7 +119,7 @@ Public Class PersonasDSTests
     <Fact>
     Public Sub DataTable1_Asociados()
         Dim adapter As New PersonasDSTableAdapters.DataTable1TableAdapter()
-        Dim loc = Town(), dni = NewDni(), nya = Tag(), legajo = CUInt(NewKey())
+        Dim loc = Town(), dni = NewDni(), nya = NewName(), legajo = CUInt(NewKey())
         Dim ent = Member(nya, dni, legajo, "N", loc)
         Dim t As New PersonasDS.AsociadosDataTable()
 
@@ -155,7 +156,7 @@ Public Class PersonasDSTests
     Public Sub Socios_InsertFillUpdateMaxLegajo()
         Dim adapter As New PersonasDSTableAdapters.sociosTableAdapter()
         Dim loc = Town(), legajo = CUInt(NewKey())
-        Dim ent = Person(Tag(), NewDni(), loc)
+        Dim ent = Person(NewName(), NewDni(), loc)
         Dim cat = Put("cat_socio", "id_cat_afiliados", "descripcion, activo", "Jubilados j9", 1)
         Dim t As New PersonasDS.sociosDataTable()
         t.AddsociosRow(0, legajo, #2039-01-10#, "issb1", 1500.25D, "Maestro", "S", "CA 123", "N", 300.5D, 7, ent, CUShort(cat), #2039-11-30#)
@@ -206,7 +207,7 @@ Public Class PersonasDSTests
     <Fact>
     Public Sub DataTableProv_ProveedoresC()
         Dim adapter As New PersonasDSTableAdapters.DataTableProvTA()
-        Dim loc = Town(), dni = NewDni(), nya = Tag(), fn = Tag(), legajo = CUInt(NewKey()), cat = CInt(NewKey())
+        Dim loc = Town(), dni = NewDni(), nya = NewName(), fn = NewName(), legajo = CUInt(NewKey()), cat = CInt(NewKey())
         Dim s = Supplier(nya, fn, dni, legajo, 0, CUInt(cat), loc)
         Dim cuil = "20-" & dni & "-1"
         Dim t As New PersonasDS.ProveedoresCDataTable()
@@ -253,8 +254,8 @@ Public Class PersonasDSTests
     <Fact>
     Public Sub Proveedores_InsertFillScalarsUpdate()
         Dim adapter As New PersonasDSTableAdapters.proveedoresTableAdapter()
-        Dim loc = Town(), legajo = CUInt(NewKey()), fn = Tag()
-        Dim ent = Person(Tag(), NewDni(), loc)
+        Dim loc = Town(), legajo = CUInt(NewKey()), fn = NewName()
+        Dim ent = Person(NewName(), NewDni(), loc)
         Dim iva = Put("iva", "id_iva", "id_iva, descript, importe", NewKey(), "Exento j9", 0D)
         Dim id As Integer
         adapter.Connection.Open()
@@ -375,7 +376,7 @@ Public Class PersonasDSTests
     <Fact>
     Public Sub PersonalCompleto_ByDniAndName()
         Dim adapter As New PersonasDSTableAdapters.PersonalCompletoTableAdapter()
-        Dim loc = Town(), dni = NewDni(), nya = Tag()
+        Dim loc = Town(), dni = NewDni(), nya = NewName()
         Dim ent = Person(nya, dni, loc)
         Dim pers = Put("personal", "id_personal", "fecha_ing, id_entidad, tipo", #2039-06-01#, ent, "Enfermero")
         Dim t As New PersonasDS.PersonalCompletoDataTable()
@@ -402,7 +403,7 @@ Public Class PersonasDSTests
     <Fact>
     Public Sub Personas_FamilyAgreementsAndNames()
         Dim adapter As New PersonasDSTableAdapters.PersonasTableAdapter()
-        Dim loc = Town(), nya = Tag()
+        Dim loc = Town(), nya = NewName()
         Dim titular = Person(nya & " titular", NewDni(), loc)
         Dim hijo = Person(nya & " hijo", NewDni(), loc)
         Dim conyuge = Person(nya & " conyuge", NewDni(), loc)
@@ -441,7 +442,7 @@ Public Class PersonasDSTests
     <Fact>
     Public Sub VistaConveniados_ByDniNameAndConvenio()
         Dim adapter As New PersonasDSTableAdapters.VistaConveniadosTableAdapter()
-        Dim loc = Town(), nya = Tag(), dni = NewDni()
+        Dim loc = Town(), nya = NewName(), dni = NewDni()
         Dim empresa = Person(nya & " SA", NewDni(), loc)
         Dim afiliado = Person(nya & " afiliado", dni, loc)
         Dim conv = Put("convenio", "id_convenio", "id_entidad, bloqueado", empresa, 0)
