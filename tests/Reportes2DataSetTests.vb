@@ -1,4 +1,4 @@
-' Jobs of Reportes2DataSet: each report's adapter reads rows of the test's own, dated in 2041.
+' Reportes2DataSet: each report's adapter reads rows of the test's own, dated in 2041.
 Public Class Reportes2DataSetTests
     Implements IDisposable
 

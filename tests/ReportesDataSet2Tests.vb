@@ -1,4 +1,4 @@
-' Jobs of ReportesDataSet, second half of its adapters: each report read back from rows of the test's own (year 2043).
+' ReportesDataSet, second half of its adapters: each report read back from rows of the test's own (year 2043).
 Public Class ReportesDataSet2Tests
     Implements IDisposable
 
