@@ -1,5 +1,5 @@
-' Pieces of ContableDS that its other files use and do not hold: the caja table whole,
-' and the members that TempTableDataTable and cuentasDataTable lack.
+' ContableDS: the caja table; TempTableDataTable's constructors, columns and rows; and
+' cuentasDataTable's setup, row creation, row events and schema.
 Partial Public Class ContableDS
     
     '''<summary>
