@@ -1,273 +1,471 @@
+Option Strict Off
+Option Explicit On
+
+'''<summary>
+'''Represents a strongly typed in-memory cache of data.
+'''</summary>
+<Global.System.Serializable(),  _
+ Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
+ Global.System.ComponentModel.DesignerCategoryAttribute("code"),  _
+ Global.System.ComponentModel.ToolboxItem(true),  _
+ Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedDataSetSchema"),  _
+ Global.System.Xml.Serialization.XmlRootAttribute("AyEcoDS"),  _
+ Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.DataSet")>  _
 Partial Public Class AyEcoDS
     Inherits Global.System.Data.DataSet
     
-    Partial Public Class entidadDataTable
-        Inherits Global.System.Data.TypedTableBase(Of entidadRow)
-        
-        Private columnid_entidad As Global.System.Data.DataColumn
-        
-        Private columncuil As Global.System.Data.DataColumn
-        
-        Private columnnya As Global.System.Data.DataColumn
-        
-        Private columnestcivil As Global.System.Data.DataColumn
-        
-        Private columnsexo As Global.System.Data.DataColumn
-        
-        Private columndom As Global.System.Data.DataColumn
-        
-        Private columntelefono As Global.System.Data.DataColumn
-        
-        Private columnfechnac As Global.System.Data.DataColumn
-        
-        Private columndni As Global.System.Data.DataColumn
-        
-        Private columntipo_doc As Global.System.Data.DataColumn
-        
-        Private columnmail As Global.System.Data.DataColumn
-        
-        Private columngrupsang As Global.System.Data.DataColumn
-        
-        Private columnobserv As Global.System.Data.DataColumn
-        
-        Private columniva As Global.System.Data.DataColumn
-        
-        Private columnfoto As Global.System.Data.DataColumn
-        
-        Private columnid_localidad As Global.System.Data.DataColumn
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As entidadDataTable = CType(MyBase.Clone,entidadDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New entidadDataTable()
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub InitVars()
-            Me.columnid_entidad = MyBase.Columns("id_entidad")
-            Me.columncuil = MyBase.Columns("cuil")
-            Me.columnnya = MyBase.Columns("nya")
-            Me.columnestcivil = MyBase.Columns("estcivil")
-            Me.columnsexo = MyBase.Columns("sexo")
-            Me.columndom = MyBase.Columns("dom")
-            Me.columntelefono = MyBase.Columns("telefono")
-            Me.columnfechnac = MyBase.Columns("fechnac")
-            Me.columndni = MyBase.Columns("dni")
-            Me.columntipo_doc = MyBase.Columns("tipo_doc")
-            Me.columnmail = MyBase.Columns("mail")
-            Me.columngrupsang = MyBase.Columns("grupsang")
-            Me.columnobserv = MyBase.Columns("observ")
-            Me.columniva = MyBase.Columns("iva")
-            Me.columnfoto = MyBase.Columns("foto")
-            Me.columnid_localidad = MyBase.Columns("id_localidad")
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Private Sub InitClass()
-            Me.columnid_entidad = New Global.System.Data.DataColumn("id_entidad", GetType(UInteger), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnid_entidad)
-            Me.columncuil = New Global.System.Data.DataColumn("cuil", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columncuil)
-            Me.columnnya = New Global.System.Data.DataColumn("nya", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnnya)
-            Me.columnestcivil = New Global.System.Data.DataColumn("estcivil", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnestcivil)
-            Me.columnsexo = New Global.System.Data.DataColumn("sexo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnsexo)
-            Me.columndom = New Global.System.Data.DataColumn("dom", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columndom)
-            Me.columntelefono = New Global.System.Data.DataColumn("telefono", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columntelefono)
-            Me.columnfechnac = New Global.System.Data.DataColumn("fechnac", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnfechnac)
-            Me.columndni = New Global.System.Data.DataColumn("dni", GetType(UInteger), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columndni)
-            Me.columntipo_doc = New Global.System.Data.DataColumn("tipo_doc", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columntipo_doc)
-            Me.columnmail = New Global.System.Data.DataColumn("mail", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnmail)
-            Me.columngrupsang = New Global.System.Data.DataColumn("grupsang", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columngrupsang)
-            Me.columnobserv = New Global.System.Data.DataColumn("observ", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnobserv)
-            Me.columniva = New Global.System.Data.DataColumn("iva", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columniva)
-            Me.columnfoto = New Global.System.Data.DataColumn("foto", GetType(Byte()), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnfoto)
-            Me.columnid_localidad = New Global.System.Data.DataColumn("id_localidad", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnid_localidad)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columndni}, false))
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint2", New Global.System.Data.DataColumn() {Me.columnid_entidad}, true))
-            Me.columnid_entidad.AllowDBNull = false
-            Me.columnid_entidad.Unique = true
-            Me.columncuil.MaxLength = 13
-            Me.columnnya.AllowDBNull = false
-            Me.columnnya.MaxLength = 50
-            Me.columnestcivil.MaxLength = 7
-            Me.columnsexo.MaxLength = 9
-            Me.columndom.MaxLength = 57
-            Me.columntelefono.MaxLength = 150
-            Me.columndni.AllowDBNull = false
-            Me.columndni.Unique = true
-            Me.columntipo_doc.MaxLength = 9
-            Me.columnmail.MaxLength = 50
-            Me.columngrupsang.MaxLength = 3
-            Me.columnobserv.MaxLength = 30
-            Me.columniva.MaxLength = 24
-            Me.columnid_localidad.AllowDBNull = false
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function NewentidadRow() As entidadRow
-            Return CType(Me.NewRow,entidadRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New entidadRow(builder)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(entidadRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent entidadRowChanged(Me, New entidadRowChangeEvent(CType(e.Row,entidadRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent entidadRowChanging(Me, New entidadRowChangeEvent(CType(e.Row,entidadRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent entidadRowDeleted(Me, New entidadRowChangeEvent(CType(e.Row,entidadRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent entidadRowDeleting(Me, New entidadRowChangeEvent(CType(e.Row,entidadRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub RemoveentidadRow(ByVal row As entidadRow)
-            Me.Rows.Remove(row)
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Shared Function GetTypedTableSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
-            Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
-            Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
-            Dim ds As AyEcoDS = New AyEcoDS()
-            Dim any1 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            any1.Namespace = "http://www.w3.org/2001/XMLSchema"
-            any1.MinOccurs = New Decimal(0)
-            any1.MaxOccurs = Decimal.MaxValue
-            any1.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
-            sequence.Items.Add(any1)
-            Dim any2 As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
-            any2.Namespace = "urn:schemas-microsoft-com:xml-diffgram-v1"
-            any2.MinOccurs = New Decimal(1)
-            any2.ProcessContents = Global.System.Xml.Schema.XmlSchemaContentProcessing.Lax
-            sequence.Items.Add(any2)
-            Dim attribute1 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
-            attribute1.Name = "namespace"
-            attribute1.FixedValue = ds.Namespace
-            type.Attributes.Add(attribute1)
-            Dim attribute2 As Global.System.Xml.Schema.XmlSchemaAttribute = New Global.System.Xml.Schema.XmlSchemaAttribute()
-            attribute2.Name = "tableTypeName"
-            attribute2.FixedValue = "entidadDataTable"
-            type.Attributes.Add(attribute2)
-            type.Particle = sequence
-            Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
-            If xs.Contains(dsSchema.TargetNamespace) Then
-                Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
-                Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
-                Try 
-                    Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
-                    dsSchema.Write(s1)
-                    Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
-                    Do While schemas.MoveNext
-                        schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
-                        s2.SetLength(0)
-                        schema.Write(s2)
-                        If (s1.Length = s2.Length) Then
-                            s1.Position = 0
-                            s2.Position = 0
-                            
-                            Do While ((s1.Position <> s1.Length)  _
-                                        AndAlso (s1.ReadByte = s2.ReadByte))
-                                
-                                
-                            Loop
-                            If (s1.Position = s1.Length) Then
-                                Return type
-                            End If
-                        End If
-                        
-                    Loop
-                Finally
-                    If (Not (s1) Is Nothing) Then
-                        s1.Close
-                    End If
-                    If (Not (s2) Is Nothing) Then
-                        s2.Close
-                    End If
-                End Try
+    Private tableentidad As entidadDataTable
+    
+    Private tablesocios As sociosDataTable
+    
+    Private tableAsociados As AsociadosDataTable
+    
+    Private tablet_ayu_eco As t_ayu_ecoDataTable
+    
+    Private tableAyEconAsiento As AyEconAsientoDataTable
+    
+    Private tableVista_Ayu_econ As Vista_Ayu_econDataTable
+    
+    Private tableCuotasAyEcon As CuotasAyEconDataTable
+    
+    Private tableayu_econo As ayu_econoDataTable
+    
+    Private _schemaSerializationMode As Global.System.Data.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Sub New()
+        MyBase.New
+        Me.BeginInit
+        Me.InitClass
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler MyBase.Relations.CollectionChanged, schemaChangedHandler
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Sub New(ByVal info As Global.System.Runtime.Serialization.SerializationInfo, ByVal context As Global.System.Runtime.Serialization.StreamingContext)
+        MyBase.New(info, context, false)
+        If (Me.IsBinarySerialized(info, context) = true) Then
+            Me.InitVars(false)
+            Dim schemaChangedHandler1 As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+            AddHandler Me.Tables.CollectionChanged, schemaChangedHandler1
+            AddHandler Me.Relations.CollectionChanged, schemaChangedHandler1
+            Return
+        End If
+        Dim strSchema As String = CType(info.GetValue("XmlSchema", GetType(String)),String)
+        If (Me.DetermineSchemaSerializationMode(info, context) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+            If (Not (ds.Tables("entidad")) Is Nothing) Then
+                MyBase.Tables.Add(New entidadDataTable(ds.Tables("entidad")))
             End If
-            xs.Add(dsSchema)
-            Return type
-        End Function
-    End Class
+            If (Not (ds.Tables("socios")) Is Nothing) Then
+                MyBase.Tables.Add(New sociosDataTable(ds.Tables("socios")))
+            End If
+            If (Not (ds.Tables("Asociados")) Is Nothing) Then
+                MyBase.Tables.Add(New AsociadosDataTable(ds.Tables("Asociados")))
+            End If
+            If (Not (ds.Tables("t_ayu_eco")) Is Nothing) Then
+                MyBase.Tables.Add(New t_ayu_ecoDataTable(ds.Tables("t_ayu_eco")))
+            End If
+            If (Not (ds.Tables("AyEconAsiento")) Is Nothing) Then
+                MyBase.Tables.Add(New AyEconAsientoDataTable(ds.Tables("AyEconAsiento")))
+            End If
+            If (Not (ds.Tables("Vista_Ayu_econ")) Is Nothing) Then
+                MyBase.Tables.Add(New Vista_Ayu_econDataTable(ds.Tables("Vista_Ayu_econ")))
+            End If
+            If (Not (ds.Tables("CuotasAyEcon")) Is Nothing) Then
+                MyBase.Tables.Add(New CuotasAyEconDataTable(ds.Tables("CuotasAyEcon")))
+            End If
+            If (Not (ds.Tables("ayu_econo")) Is Nothing) Then
+                MyBase.Tables.Add(New ayu_econoDataTable(ds.Tables("ayu_econo")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXmlSchema(New Global.System.Xml.XmlTextReader(New Global.System.IO.StringReader(strSchema)))
+        End If
+        Me.GetSerializationData(info, context)
+        Dim schemaChangedHandler As Global.System.ComponentModel.CollectionChangeEventHandler = AddressOf Me.SchemaChanged
+        AddHandler MyBase.Tables.CollectionChanged, schemaChangedHandler
+        AddHandler Me.Relations.CollectionChanged, schemaChangedHandler
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property entidad() As entidadDataTable
+        Get
+            Return Me.tableentidad
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property socios() As sociosDataTable
+        Get
+            Return Me.tablesocios
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Asociados() As AsociadosDataTable
+        Get
+            Return Me.tableAsociados
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property t_ayu_eco() As t_ayu_ecoDataTable
+        Get
+            Return Me.tablet_ayu_eco
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property AyEconAsiento() As AyEconAsientoDataTable
+        Get
+            Return Me.tableAyEconAsiento
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property Vista_Ayu_econ() As Vista_Ayu_econDataTable
+        Get
+            Return Me.tableVista_Ayu_econ
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property CuotasAyEcon() As CuotasAyEconDataTable
+        Get
+            Return Me.tableCuotasAyEcon
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.Browsable(false),  _
+     Global.System.ComponentModel.DesignerSerializationVisibility(Global.System.ComponentModel.DesignerSerializationVisibility.Content)>  _
+    Public ReadOnly Property ayu_econo() As ayu_econoDataTable
+        Get
+            Return Me.tableayu_econo
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.BrowsableAttribute(true),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Visible)>  _
+    Public Overrides Property SchemaSerializationMode() As Global.System.Data.SchemaSerializationMode
+        Get
+            Return Me._schemaSerializationMode
+        End Get
+        Set
+            Me._schemaSerializationMode = value
+        End Set
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Tables() As Global.System.Data.DataTableCollection
+        Get
+            Return MyBase.Tables
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
+     Global.System.ComponentModel.DesignerSerializationVisibilityAttribute(Global.System.ComponentModel.DesignerSerializationVisibility.Hidden)>  _
+    Public Shadows ReadOnly Property Relations() As Global.System.Data.DataRelationCollection
+        Get
+            Return MyBase.Relations
+        End Get
+    End Property
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Sub InitializeDerivedDataSet()
+        Me.BeginInit
+        Me.InitClass
+        Me.EndInit
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Overrides Function Clone() As Global.System.Data.DataSet
+        Dim cln As AyEcoDS = CType(MyBase.Clone,AyEcoDS)
+        cln.InitVars
+        cln.SchemaSerializationMode = Me.SchemaSerializationMode
+        Return cln
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function ShouldSerializeTables() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function ShouldSerializeRelations() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Sub ReadXmlSerializable(ByVal reader As Global.System.Xml.XmlReader)
+        If (Me.DetermineSchemaSerializationMode(reader) = Global.System.Data.SchemaSerializationMode.IncludeSchema) Then
+            Me.Reset
+            Dim ds As Global.System.Data.DataSet = New Global.System.Data.DataSet()
+            ds.ReadXml(reader)
+            If (Not (ds.Tables("entidad")) Is Nothing) Then
+                MyBase.Tables.Add(New entidadDataTable(ds.Tables("entidad")))
+            End If
+            If (Not (ds.Tables("socios")) Is Nothing) Then
+                MyBase.Tables.Add(New sociosDataTable(ds.Tables("socios")))
+            End If
+            If (Not (ds.Tables("Asociados")) Is Nothing) Then
+                MyBase.Tables.Add(New AsociadosDataTable(ds.Tables("Asociados")))
+            End If
+            If (Not (ds.Tables("t_ayu_eco")) Is Nothing) Then
+                MyBase.Tables.Add(New t_ayu_ecoDataTable(ds.Tables("t_ayu_eco")))
+            End If
+            If (Not (ds.Tables("AyEconAsiento")) Is Nothing) Then
+                MyBase.Tables.Add(New AyEconAsientoDataTable(ds.Tables("AyEconAsiento")))
+            End If
+            If (Not (ds.Tables("Vista_Ayu_econ")) Is Nothing) Then
+                MyBase.Tables.Add(New Vista_Ayu_econDataTable(ds.Tables("Vista_Ayu_econ")))
+            End If
+            If (Not (ds.Tables("CuotasAyEcon")) Is Nothing) Then
+                MyBase.Tables.Add(New CuotasAyEconDataTable(ds.Tables("CuotasAyEcon")))
+            End If
+            If (Not (ds.Tables("ayu_econo")) Is Nothing) Then
+                MyBase.Tables.Add(New ayu_econoDataTable(ds.Tables("ayu_econo")))
+            End If
+            Me.DataSetName = ds.DataSetName
+            Me.Prefix = ds.Prefix
+            Me.Namespace = ds.Namespace
+            Me.Locale = ds.Locale
+            Me.CaseSensitive = ds.CaseSensitive
+            Me.EnforceConstraints = ds.EnforceConstraints
+            Me.Merge(ds, false, Global.System.Data.MissingSchemaAction.Add)
+            Me.InitVars
+        Else
+            Me.ReadXml(reader)
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Protected Overrides Function GetSchemaSerializable() As Global.System.Xml.Schema.XmlSchema
+        Dim stream As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+        Me.WriteXmlSchema(New Global.System.Xml.XmlTextWriter(stream, Nothing))
+        stream.Position = 0
+        Return Global.System.Xml.Schema.XmlSchema.Read(New Global.System.Xml.XmlTextReader(stream), Nothing)
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Overloads Sub InitVars()
+        Me.InitVars(true)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Friend Overloads Sub InitVars(ByVal initTable As Boolean)
+        Me.tableentidad = CType(MyBase.Tables("entidad"),entidadDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableentidad) Is Nothing) Then
+                Me.tableentidad.InitVars
+            End If
+        End If
+        Me.tablesocios = CType(MyBase.Tables("socios"),sociosDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablesocios) Is Nothing) Then
+                Me.tablesocios.InitVars
+            End If
+        End If
+        Me.tableAsociados = CType(MyBase.Tables("Asociados"),AsociadosDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAsociados) Is Nothing) Then
+                Me.tableAsociados.InitVars
+            End If
+        End If
+        Me.tablet_ayu_eco = CType(MyBase.Tables("t_ayu_eco"),t_ayu_ecoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tablet_ayu_eco) Is Nothing) Then
+                Me.tablet_ayu_eco.InitVars
+            End If
+        End If
+        Me.tableAyEconAsiento = CType(MyBase.Tables("AyEconAsiento"),AyEconAsientoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableAyEconAsiento) Is Nothing) Then
+                Me.tableAyEconAsiento.InitVars
+            End If
+        End If
+        Me.tableVista_Ayu_econ = CType(MyBase.Tables("Vista_Ayu_econ"),Vista_Ayu_econDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableVista_Ayu_econ) Is Nothing) Then
+                Me.tableVista_Ayu_econ.InitVars
+            End If
+        End If
+        Me.tableCuotasAyEcon = CType(MyBase.Tables("CuotasAyEcon"),CuotasAyEconDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableCuotasAyEcon) Is Nothing) Then
+                Me.tableCuotasAyEcon.InitVars
+            End If
+        End If
+        Me.tableayu_econo = CType(MyBase.Tables("ayu_econo"),ayu_econoDataTable)
+        If (initTable = true) Then
+            If (Not (Me.tableayu_econo) Is Nothing) Then
+                Me.tableayu_econo.InitVars
+            End If
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub InitClass()
+        Me.DataSetName = "AyEcoDS"
+        Me.Prefix = ""
+        Me.Namespace = "http://tempuri.org/AyEcoDS.xsd"
+        Me.EnforceConstraints = true
+        Me.SchemaSerializationMode = Global.System.Data.SchemaSerializationMode.IncludeSchema
+        Me.tableentidad = New entidadDataTable()
+        MyBase.Tables.Add(Me.tableentidad)
+        Me.tablesocios = New sociosDataTable()
+        MyBase.Tables.Add(Me.tablesocios)
+        Me.tableAsociados = New AsociadosDataTable()
+        MyBase.Tables.Add(Me.tableAsociados)
+        Me.tablet_ayu_eco = New t_ayu_ecoDataTable()
+        MyBase.Tables.Add(Me.tablet_ayu_eco)
+        Me.tableAyEconAsiento = New AyEconAsientoDataTable()
+        MyBase.Tables.Add(Me.tableAyEconAsiento)
+        Me.tableVista_Ayu_econ = New Vista_Ayu_econDataTable()
+        MyBase.Tables.Add(Me.tableVista_Ayu_econ)
+        Me.tableCuotasAyEcon = New CuotasAyEconDataTable()
+        MyBase.Tables.Add(Me.tableCuotasAyEcon)
+        Me.tableayu_econo = New ayu_econoDataTable()
+        MyBase.Tables.Add(Me.tableayu_econo)
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeentidad() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializesocios() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeAsociados() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializet_ayu_eco() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeAyEconAsiento() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeVista_Ayu_econ() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeCuotasAyEcon() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Function ShouldSerializeayu_econo() As Boolean
+        Return false
+    End Function
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Private Sub SchemaChanged(ByVal sender As Object, ByVal e As Global.System.ComponentModel.CollectionChangeEventArgs)
+        If (e.Action = Global.System.ComponentModel.CollectionChangeAction.Remove) Then
+            Me.InitVars
+        End If
+    End Sub
+    
+    <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+    Public Shared Function GetTypedDataSetSchema(ByVal xs As Global.System.Xml.Schema.XmlSchemaSet) As Global.System.Xml.Schema.XmlSchemaComplexType
+        Dim ds As AyEcoDS = New AyEcoDS()
+        Dim type As Global.System.Xml.Schema.XmlSchemaComplexType = New Global.System.Xml.Schema.XmlSchemaComplexType()
+        Dim sequence As Global.System.Xml.Schema.XmlSchemaSequence = New Global.System.Xml.Schema.XmlSchemaSequence()
+        Dim any As Global.System.Xml.Schema.XmlSchemaAny = New Global.System.Xml.Schema.XmlSchemaAny()
+        any.Namespace = ds.Namespace
+        sequence.Items.Add(any)
+        type.Particle = sequence
+        Dim dsSchema As Global.System.Xml.Schema.XmlSchema = ds.GetSchemaSerializable
+        If xs.Contains(dsSchema.TargetNamespace) Then
+            Dim s1 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Dim s2 As Global.System.IO.MemoryStream = New Global.System.IO.MemoryStream()
+            Try 
+                Dim schema As Global.System.Xml.Schema.XmlSchema = Nothing
+                dsSchema.Write(s1)
+                Dim schemas As Global.System.Collections.IEnumerator = xs.Schemas(dsSchema.TargetNamespace).GetEnumerator
+                Do While schemas.MoveNext
+                    schema = CType(schemas.Current,Global.System.Xml.Schema.XmlSchema)
+                    s2.SetLength(0)
+                    schema.Write(s2)
+                    If (s1.Length = s2.Length) Then
+                        s1.Position = 0
+                        s2.Position = 0
+                        
+                        Do While ((s1.Position <> s1.Length)  _
+                                    AndAlso (s1.ReadByte = s2.ReadByte))
+                            
+                            
+                        Loop
+                        If (s1.Position = s1.Length) Then
+                            Return type
+                        End If
+                    End If
+                    
+                Loop
+            Finally
+                If (Not (s1) Is Nothing) Then
+                    s1.Close
+                End If
+                If (Not (s2) Is Nothing) Then
+                    s2.Close
+                End If
+            End Try
+        End If
+        xs.Add(dsSchema)
+        Return type
+    End Function
     
     '''<summary>
     '''Represents the strongly named DataTable class.
     '''</summary>
-    <Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
-     Global.System.Serializable(),  _
+    <Global.System.Serializable(),  _
+     Global.System.CodeDom.Compiler.GeneratedCodeAttribute("System.Data.Design.TypedDataSetGenerator", "2.0.0.0"),  _
      Global.System.Xml.Serialization.XmlSchemaProviderAttribute("GetTypedTableSchema")>  _
-    Partial Public Class sociosDataTable
-        Inherits Global.System.Data.TypedTableBase(Of sociosRow)
-        
-        Private columnid_socio As Global.System.Data.DataColumn
-        
-        Private columnlegajo As Global.System.Data.DataColumn
-        
-        Private columnfecha_ing As Global.System.Data.DataColumn
-        
-        Private columnissb As Global.System.Data.DataColumn
-        
-        Private columnsueldo As Global.System.Data.DataColumn
-        
-        Private columncargo As Global.System.Data.DataColumn
-        
-        Private columnimp_gcias As Global.System.Data.DataColumn
-        
-        Private columncaja_aho As Global.System.Data.DataColumn
-        
-        Private columnbloqueado As Global.System.Data.DataColumn
-        
-        Private columnid_entidad As Global.System.Data.DataColumn
-        
-        Private columnid_cat_afiliados As Global.System.Data.DataColumn
+    Partial Public Class entidadDataTable
+        Inherits Global.System.Data.TypedTableBase(Of entidadRow)
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public Sub New()
             MyBase.New
-            Me.TableName = "socios"
+            Me.TableName = "entidad"
             Me.BeginInit
             Me.InitClass
             Me.EndInit
@@ -297,69 +495,6 @@ Partial Public Class AyEcoDS
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property id_socioColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnid_socio
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property legajoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnlegajo
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property fecha_ingColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnfecha_ing
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property issbColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnissb
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property sueldoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnsueldo
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property cargoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columncargo
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property imp_gciasColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnimp_gcias
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property caja_ahoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columncaja_aho
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property bloqueadoColumn() As Global.System.Data.DataColumn
-            Get
-                Return Me.columnbloqueado
-            End Get
-        End Property
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
         Public ReadOnly Property id_entidadColumn() As Global.System.Data.DataColumn
             Get
                 Return Me.columnid_entidad
@@ -367,9 +502,107 @@ Partial Public Class AyEcoDS
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public ReadOnly Property id_cat_afiliadosColumn() As Global.System.Data.DataColumn
+        Public ReadOnly Property cuilColumn() As Global.System.Data.DataColumn
             Get
-                Return Me.columnid_cat_afiliados
+                Return Me.columncuil
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property nyaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnnya
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property estcivilColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnestcivil
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property sexoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnsexo
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property domColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndom
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property telefonoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntelefono
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property fechnacColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfechnac
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property dniColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columndni
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property tipo_docColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columntipo_doc
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property mailColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnmail
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property grupsangColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columngrupsang
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property observColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnobserv
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property ivaColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columniva
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property fotoColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnfoto
+            End Get
+        End Property
+        
+        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
+        Public ReadOnly Property id_localidadColumn() As Global.System.Data.DataColumn
+            Get
+                Return Me.columnid_localidad
             End Get
         End Property
         
@@ -382,151 +615,54 @@ Partial Public Class AyEcoDS
         End Property
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Default ReadOnly Property Item(ByVal index As Integer) As sociosRow
+        Public Default ReadOnly Property Item(ByVal index As Integer) As entidadRow
             Get
-                Return CType(Me.Rows(index),sociosRow)
+                Return CType(Me.Rows(index),entidadRow)
             End Get
         End Property
         
-        Public Event sociosRowChanging As sociosRowChangeEventHandler
+        Public Event entidadRowChanging As entidadRowChangeEventHandler
         
-        Public Event sociosRowChanged As sociosRowChangeEventHandler
+        Public Event entidadRowChanged As entidadRowChangeEventHandler
         
-        Public Event sociosRowDeleting As sociosRowChangeEventHandler
+        Public Event entidadRowDeleting As entidadRowChangeEventHandler
         
-        Public Event sociosRowDeleted As sociosRowChangeEventHandler
+        Public Event entidadRowDeleted As entidadRowChangeEventHandler
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overloads Sub AddsociosRow(ByVal row As sociosRow)
+        Public Overloads Sub AddentidadRow(ByVal row As entidadRow)
             Me.Rows.Add(row)
         End Sub
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overloads Function AddsociosRow(ByVal id_socio As UInteger, ByVal legajo As UInteger, ByVal fecha_ing As Date, ByVal issb As String, ByVal sueldo As Double, ByVal cargo As String, ByVal imp_gcias As String, ByVal caja_aho As String, ByVal bloqueado As String, ByVal id_entidad As UInteger, ByVal id_cat_afiliados As Short) As sociosRow
-            Dim rowsociosRow As sociosRow = CType(Me.NewRow,sociosRow)
-            Dim columnValuesArray() As Object = New Object() {id_socio, legajo, fecha_ing, issb, sueldo, cargo, imp_gcias, caja_aho, bloqueado, id_entidad, id_cat_afiliados}
-            rowsociosRow.ItemArray = columnValuesArray
-            Me.Rows.Add(rowsociosRow)
-            Return rowsociosRow
+        Public Overloads Function AddentidadRow( _
+                    ByVal id_entidad As UInteger,  _
+                    ByVal cuil As String,  _
+                    ByVal nya As String,  _
+                    ByVal estcivil As String,  _
+                    ByVal sexo As String,  _
+                    ByVal dom As String,  _
+                    ByVal telefono As String,  _
+                    ByVal fechnac As Date,  _
+                    ByVal dni As UInteger,  _
+                    ByVal tipo_doc As String,  _
+                    ByVal mail As String,  _
+                    ByVal grupsang As String,  _
+                    ByVal observ As String,  _
+                    ByVal iva As String,  _
+                    ByVal foto() As Byte,  _
+                    ByVal id_localidad As Short) As entidadRow
+            Dim rowentidadRow As entidadRow = CType(Me.NewRow,entidadRow)
+            Dim columnValuesArray() As Object = New Object() {id_entidad, cuil, nya, estcivil, sexo, dom, telefono, fechnac, dni, tipo_doc, mail, grupsang, observ, iva, foto, id_localidad}
+            rowentidadRow.ItemArray = columnValuesArray
+            Me.Rows.Add(rowentidadRow)
+            Return rowentidadRow
         End Function
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function FindByid_socio(ByVal id_socio As UInteger) As sociosRow
-            Return CType(Me.Rows.Find(New Object() {id_socio}),sociosRow)
+        Public Function FindByid_entidad(ByVal id_entidad As UInteger) As entidadRow
+            Return CType(Me.Rows.Find(New Object() {id_entidad}),entidadRow)
         End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Overrides Function Clone() As Global.System.Data.DataTable
-            Dim cln As sociosDataTable = CType(MyBase.Clone,sociosDataTable)
-            cln.InitVars
-            Return cln
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Function CreateInstance() As Global.System.Data.DataTable
-            Return New sociosDataTable()
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Friend Sub InitVars()
-            Me.columnid_socio = MyBase.Columns("id_socio")
-            Me.columnlegajo = MyBase.Columns("legajo")
-            Me.columnfecha_ing = MyBase.Columns("fecha_ing")
-            Me.columnissb = MyBase.Columns("issb")
-            Me.columnsueldo = MyBase.Columns("sueldo")
-            Me.columncargo = MyBase.Columns("cargo")
-            Me.columnimp_gcias = MyBase.Columns("imp_gcias")
-            Me.columncaja_aho = MyBase.Columns("caja_aho")
-            Me.columnbloqueado = MyBase.Columns("bloqueado")
-            Me.columnid_entidad = MyBase.Columns("id_entidad")
-            Me.columnid_cat_afiliados = MyBase.Columns("id_cat_afiliados")
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Private Sub InitClass()
-            Me.columnid_socio = New Global.System.Data.DataColumn("id_socio", GetType(UInteger), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnid_socio)
-            Me.columnlegajo = New Global.System.Data.DataColumn("legajo", GetType(UInteger), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnlegajo)
-            Me.columnfecha_ing = New Global.System.Data.DataColumn("fecha_ing", GetType(Date), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnfecha_ing)
-            Me.columnissb = New Global.System.Data.DataColumn("issb", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnissb)
-            Me.columnsueldo = New Global.System.Data.DataColumn("sueldo", GetType(Double), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnsueldo)
-            Me.columncargo = New Global.System.Data.DataColumn("cargo", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columncargo)
-            Me.columnimp_gcias = New Global.System.Data.DataColumn("imp_gcias", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnimp_gcias)
-            Me.columncaja_aho = New Global.System.Data.DataColumn("caja_aho", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columncaja_aho)
-            Me.columnbloqueado = New Global.System.Data.DataColumn("bloqueado", GetType(String), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnbloqueado)
-            Me.columnid_entidad = New Global.System.Data.DataColumn("id_entidad", GetType(UInteger), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnid_entidad)
-            Me.columnid_cat_afiliados = New Global.System.Data.DataColumn("id_cat_afiliados", GetType(Short), Nothing, Global.System.Data.MappingType.Element)
-            MyBase.Columns.Add(Me.columnid_cat_afiliados)
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint1", New Global.System.Data.DataColumn() {Me.columnlegajo}, false))
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint2", New Global.System.Data.DataColumn() {Me.columnid_entidad}, false))
-            Me.Constraints.Add(New Global.System.Data.UniqueConstraint("Constraint3", New Global.System.Data.DataColumn() {Me.columnid_socio}, true))
-            Me.columnid_socio.AllowDBNull = false
-            Me.columnid_socio.Unique = true
-            Me.columnlegajo.AllowDBNull = false
-            Me.columnlegajo.Unique = true
-            Me.columnissb.MaxLength = 100
-            Me.columncargo.MaxLength = 60
-            Me.columnimp_gcias.MaxLength = 1
-            Me.columncaja_aho.MaxLength = 100
-            Me.columnbloqueado.AllowDBNull = false
-            Me.columnbloqueado.MaxLength = 1
-            Me.columnid_entidad.AllowDBNull = false
-            Me.columnid_entidad.Unique = true
-            Me.columnid_cat_afiliados.AllowDBNull = false
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Function NewsociosRow() As sociosRow
-            Return CType(Me.NewRow,sociosRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Function NewRowFromBuilder(ByVal builder As Global.System.Data.DataRowBuilder) As Global.System.Data.DataRow
-            Return New sociosRow(builder)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Function GetRowType() As Global.System.Type
-            Return GetType(sociosRow)
-        End Function
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowChanged(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanged(e)
-            RaiseEvent sociosRowChanged(Me, New sociosRowChangeEvent(CType(e.Row,sociosRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowChanging(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowChanging(e)
-            RaiseEvent sociosRowChanging(Me, New sociosRowChangeEvent(CType(e.Row,sociosRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowDeleted(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleted(e)
-            RaiseEvent sociosRowDeleted(Me, New sociosRowChangeEvent(CType(e.Row,sociosRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Protected Overrides Sub OnRowDeleting(ByVal e As Global.System.Data.DataRowChangeEventArgs)
-            MyBase.OnRowDeleting(e)
-            RaiseEvent sociosRowDeleting(Me, New sociosRowChangeEvent(CType(e.Row,sociosRow), e.Action))
-        End Sub
-        
-        <Global.System.Diagnostics.DebuggerNonUserCodeAttribute()>  _
-        Public Sub RemovesociosRow(ByVal row As sociosRow)
-            Me.Rows.Remove(row)
-        End Sub
         
     End Class
     
