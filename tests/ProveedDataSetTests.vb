@@ -181,6 +181,7 @@ Public Class ProveedDataSetTests
 
     <Fact>
     Public Sub Movimientos_InsertFillsUpdateDelete()
+        TestDb.Exec("ALTER TABLE movimientos AUTO_INCREMENT = 40000") ' ids above the 16-bit range
         Dim adapter As New ProveedDataSetTableAdapters.movimientosTableAdapter()
         Dim s = NewStock()
         Try
@@ -194,7 +195,7 @@ Public Class ProveedDataSetTests
             Assert.Equal(CType(7US, UShort?), adapter.ScalarQueryIDepot(CShort(s.Suc), CUInt(s.Stk)))
 
             Dim t As New ProveedDataSet.movimientosDataTable()
-            adapter.FillByBetweenMovs(t, CShort(first), CShort(last))
+            adapter.FillByBetweenMovs(t, first, last)
             Assert.Equal({"INGRESO", "TRANSLADO"}, t.Cast(Of ProveedDataSet.movimientosRow)().Where(Function(r) r.id = CUInt(s.Stk)).OrderBy(Function(r) r.id_movimiento).Select(Function(r) r.estado).ToArray())
             t.Clear()
             adapter.FillByMovDProdDSuc(t, s.Suc)
@@ -213,7 +214,7 @@ Public Class ProveedDataSetTests
             Assert.Equal(1, adapter.Update(u))
             Assert.Equal("13:00", CStr(TestDb.Exec("SELECT hora FROM movimientos WHERE id_movimiento = ?p0", last)))
             Assert.Equal(1, adapter.Delete(last))
-            Assert.Equal(1, adapter.DeleteQueryBetweenMovs(CShort(first), CShort(first)))
+            Assert.Equal(1, adapter.DeleteQueryBetweenMovs(first, first))
             Assert.Equal(0L, CLng(TestDb.Exec("SELECT COUNT(*) FROM movimientos WHERE id = ?p0", s.Stk)))
         Finally
             Drop(s)

@@ -97,7 +97,7 @@ Public Class ReportesDataSet1Tests
             If u.Item2 = "TRANSLADO" Then Row("movimientos", "id", id, "fecha", #1/6/1942#, "hora", "10:00", "estado", u.Item2, "id_suc", suc, "identif_dep", 0)
         Next
         Dim adapter As New ReportesDataSetTableAdapters.AntiguedadTableAdapter()
-        Dim meses = Math.Round(CDec((Date.Today - #1/5/1942#).Days) / 12D, 4)
+        Dim meses = Math.Round(CDec((Date.Today - #1/5/1942#).Days) / 30D, 4)
 
         Dim r = adapter.GetData().Cast(Of ReportesDataSet.AntiguedadRow)().Single(Function(x) x.id_prod = prod)
         Assert.Equal("J12 YERBA - PLAYADITO", r.descrip)
@@ -554,21 +554,26 @@ Public Class ReportesDataSet1Tests
         Dim n = NroFactura(1).Nro
         Dim f = Factura(n, #10/5/2042#, Ent("J12 PACIENTE"), "VENTA")
         Row("medicamentos_vendidos", "id_stock_med", stock(0), "id_factura", f, "id_linea", Linea(f, "J12 IBUPROFENO VENTA", 90D, 1))
+        ' A second invoice of the same day is a row of its own, with its number and amount.
+        Dim n2 = NroFactura(1).Nro
+        Dim f2 = Factura(n2, #10/5/2042#, Ent("J12 PACIENTE"), "VENTA")
+        Row("medicamentos_vendidos", "id_stock_med", stock(1), "id_factura", f2, "id_linea", Linea(f2, "J12 IBUPROFENO VENTA", 95D, 1))
         Dim adapter As New ReportesDataSetTableAdapters.FichaMedicamentoTableAdapter()
         Dim t As New ReportesDataSet.FichaMedicamentoDataTable()
 
         For Each fill In {Sub() adapter.Fill(t, CInt(suc), reg), Sub() adapter.FillByRegistroFechas(t, CInt(suc), reg, #10/1/2042#, #10/31/2042#)}
             fill()
-            Assert.Equal({"Ingreso al Stock", "Venta"}, t.Cast(Of ReportesDataSet.FichaMedicamentoRow)().Select(Function(x) x.estado))
-            Assert.Equal({#10/2/2042#, #10/5/2042#}, t.Cast(Of ReportesDataSet.FichaMedicamentoRow)().Select(Function(x) x.fecha))
-            Assert.Equal({2L, 1L}, t.Cast(Of ReportesDataSet.FichaMedicamentoRow)().Select(Function(x) x.cant))
-            Assert.Equal({"J12 IBUPROFENO 400 MG X 10", "J12 IBUPROFENO VENTA"}, t.Cast(Of ReportesDataSet.FichaMedicamentoRow)().Select(Function(x) x.descripcion))
-            Assert.Equal({90D, 90D}, t.Cast(Of ReportesDataSet.FichaMedicamentoRow)().Select(Function(x) x.precio))
-            Assert.Equal({"", n}, t.Cast(Of ReportesDataSet.FichaMedicamentoRow)().Select(Function(x) x.nro_factura))
+            Dim rows = t.Cast(Of ReportesDataSet.FichaMedicamentoRow)().OrderBy(Function(x) x.fecha).ThenBy(Function(x) x.precio).ToArray()
+            Assert.Equal({"Ingreso al Stock", "Venta", "Venta"}, rows.Select(Function(x) x.estado))
+            Assert.Equal({#10/2/2042#, #10/5/2042#, #10/5/2042#}, rows.Select(Function(x) x.fecha))
+            Assert.Equal({2L, 1L, 1L}, rows.Select(Function(x) x.cant))
+            Assert.Equal({"J12 IBUPROFENO 400 MG X 10", "J12 IBUPROFENO VENTA", "J12 IBUPROFENO VENTA"}, rows.Select(Function(x) x.descripcion))
+            Assert.Equal({90D, 90D, 95D}, rows.Select(Function(x) x.precio))
+            Assert.Equal({"", n, n2}, rows.Select(Function(x) x.nro_factura))
         Next
         adapter.FillByRegistroFechas(t, CInt(suc), reg, #6/1/2042#, #6/30/2042#)
         Assert.Empty(t)
-        Assert.Equal(2, adapter.GetData(CInt(suc), reg).Count)
+        Assert.Equal(3, adapter.GetData(CInt(suc), reg).Count)
     End Sub
 
     <Fact>

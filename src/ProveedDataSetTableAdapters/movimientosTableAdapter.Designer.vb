@@ -244,16 +244,16 @@ Namespace ProveedDataSetTableAdapters
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.MySql.Data.MySqlClient.MySqlParameter = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "?idmov1"
-            param.DbType = Global.System.Data.DbType.Int16
-            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int16
+            param.DbType = Global.System.Data.DbType.Int32
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
             param.IsNullable = true
             param.SourceColumn = "id_movimiento"
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
             Me._commandCollection(1).Parameters.Add(param)
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "?idmov2"
-            param.DbType = Global.System.Data.DbType.Int16
-            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int16
+            param.DbType = Global.System.Data.DbType.Int32
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
             param.IsNullable = true
             param.SourceColumn = "id_movimiento"
             param.SourceVersion = Global.System.Data.DataRowVersion.Original
@@ -266,15 +266,15 @@ Namespace ProveedDataSetTableAdapters
             Me._commandCollection(2).CommandType = Global.System.Data.CommandType.Text
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "?idmov1"
-            param.DbType = Global.System.Data.DbType.Int16
-            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int16
+            param.DbType = Global.System.Data.DbType.Int32
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
             param.IsNullable = true
             param.SourceColumn = "id_movimiento"
             Me._commandCollection(2).Parameters.Add(param)
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "?idmov2"
-            param.DbType = Global.System.Data.DbType.Int16
-            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int16
+            param.DbType = Global.System.Data.DbType.Int32
+            param.MySqlDbType = Global.MySql.Data.MySqlClient.MySqlDbType.Int32
             param.IsNullable = true
             param.SourceColumn = "id_movimiento"
             Me._commandCollection(2).Parameters.Add(param)
@@ -363,10 +363,10 @@ Namespace ProveedDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Fill, false)>  _
-        Public Overloads Overridable Function FillByBetweenMovs(ByVal dataTable As ProveedDataSet.movimientosDataTable, ByVal idmov1 As Short, ByVal idmov2 As Short) As Integer
+        Public Overloads Overridable Function FillByBetweenMovs(ByVal dataTable As ProveedDataSet.movimientosDataTable, ByVal idmov1 As Integer, ByVal idmov2 As Integer) As Integer
             Me.Adapter.SelectCommand = Me.CommandCollection(2)
-            Me.Adapter.SelectCommand.Parameters(0).Value = CType(idmov1,Short)
-            Me.Adapter.SelectCommand.Parameters(1).Value = CType(idmov2,Short)
+            Me.Adapter.SelectCommand.Parameters(0).Value = CType(idmov1,Integer)
+            Me.Adapter.SelectCommand.Parameters(1).Value = CType(idmov2,Integer)
             If (Me.ClearBeforeFill = true) Then
                 dataTable.Clear
             End If
@@ -518,10 +518,10 @@ Namespace ProveedDataSetTableAdapters
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter"),  _
          Global.System.ComponentModel.DataObjectMethodAttribute(Global.System.ComponentModel.DataObjectMethodType.Delete, false)>  _
-        Public Overloads Overridable Function DeleteQueryBetweenMovs(ByVal idmov1 As Short, ByVal idmov2 As Short) As Integer
+        Public Overloads Overridable Function DeleteQueryBetweenMovs(ByVal idmov1 As Integer, ByVal idmov2 As Integer) As Integer
             Dim command As Global.MySql.Data.MySqlClient.MySqlCommand = Me.CommandCollection(1)
-            command.Parameters(0).Value = CType(idmov1,Short)
-            command.Parameters(1).Value = CType(idmov2,Short)
+            command.Parameters(0).Value = CType(idmov1,Integer)
+            command.Parameters(1).Value = CType(idmov2,Integer)
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
                         <> Global.System.Data.ConnectionState.Open) Then
@@ -596,7 +596,7 @@ Namespace ProveedDataSetTableAdapters
         
         <Global.System.Diagnostics.DebuggerNonUserCodeAttribute(),  _
          Global.System.ComponentModel.Design.HelpKeywordAttribute("vs.data.TableAdapter")>  _
-        Public Overloads Overridable Function UltimoScalarQuery() As Global.System.Nullable(Of Short)
+        Public Overloads Overridable Function UltimoScalarQuery() As Global.System.Nullable(Of Integer)
             Dim command As Global.MySql.Data.MySqlClient.MySqlCommand = Me.CommandCollection(7)
             Dim previousConnectionState As Global.System.Data.ConnectionState = command.Connection.State
             If ((command.Connection.State And Global.System.Data.ConnectionState.Open)  _
@@ -613,9 +613,9 @@ Namespace ProveedDataSetTableAdapters
             End Try
             If ((returnValue Is Nothing)  _
                         OrElse (returnValue.GetType Is GetType(Global.System.DBNull))) Then
-                Return New Global.System.Nullable(Of Short)()
+                Return New Global.System.Nullable(Of Integer)()
             Else
-                Return New Global.System.Nullable(Of Short)(CType(returnValue,Short))
+                Return New Global.System.Nullable(Of Integer)(CType(returnValue,Integer))
             End If
         End Function
     End Class

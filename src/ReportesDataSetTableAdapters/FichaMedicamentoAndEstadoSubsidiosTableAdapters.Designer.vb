@@ -144,7 +144,7 @@ INNER JOIN medicamentos_vendidos mv ON ln.id_factura = mv.id_factura AND ln.id_l
 INNER JOIN stockmedicamentos sm ON mv.id_stock_med = sm.id_stock_med 
 INNER JOIN precio_med pm on pm.id_precio=sm.id_precio
 WHERE        sm.id_suc = ?idSuc and pm.nro_registro=?NroRegistro
-GROUP BY f.fecha)) as todo
+GROUP BY f.fecha, f.id_factura)) as todo
 order by fecha"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.MySql.Data.MySqlClient.MySqlParameter = New Global.MySql.Data.MySqlClient.MySqlParameter()
@@ -190,7 +190,7 @@ INNER JOIN medicamentos_vendidos mv ON ln.id_factura = mv.id_factura AND ln.id_l
 INNER JOIN stockmedicamentos sm ON mv.id_stock_med = sm.id_stock_med 
 INNER JOIN precio_med pm on pm.id_precio=sm.id_precio
 WHERE sm.id_suc = ?suc and pm.nro_registro=?registro and fecha between ?fdesde and ?fhasta
-GROUP BY f.fecha)) as todo
+GROUP BY f.fecha, f.id_factura)) as todo
 order by fecha"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             param = New Global.MySql.Data.MySqlClient.MySqlParameter()

@@ -399,7 +399,7 @@ Namespace ReportesDataSetTableAdapters
             Me._commandCollection(0) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(0).Connection = Me.Connection
             Me._commandCollection(0).CommandText = "SELECT     productos.id_prod, CONCAT(productos.descrip, ' - ', productos.marca) AS descrip, COUNT(productos_stk.id) AS cant, movs.fecha, DATEDIFF(NOW(), "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "                      movs.fecha) / 12 AS Meses"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "                      movs.fecha) / 30 AS Meses"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "FROM         productos_stk INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                      productos ON productos.id_prod = productos_stk.id_prod AND productos_stk.vendido = 0 INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                          (SELECT     id, fecha"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
@@ -409,12 +409,12 @@ Namespace ReportesDataSetTableAdapters
                 "                                                         FROM          movimientos"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                                                         WHERE      (m.id = id))) AND (estado <> 'TRANSLADO')) movs ON productos_stk.id = movs.id"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "GROUP BY productos.id_prod"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "HAVING      (DATEDIFF(NOW(), movs.fecha) / 12 > 1)"
+                "HAVING      (DATEDIFF(NOW(), movs.fecha) / 30 > 1)"
             Me._commandCollection(0).CommandType = Global.System.Data.CommandType.Text
             Me._commandCollection(1) = New Global.MySql.Data.MySqlClient.MySqlCommand()
             Me._commandCollection(1).Connection = Me.Connection
             Me._commandCollection(1).CommandText = "SELECT     productos.id_prod, CONCAT(productos.descrip, ' - ', productos.marca) AS descrip, COUNT(productos_stk.id) AS cant, movs.fecha, DATEDIFF(NOW(), "&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "                      movs.fecha) / 12 AS Meses"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
+                "                      movs.fecha) / 30 AS Meses"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "FROM         productos_stk INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                      productos ON productos.id_prod = productos_stk.id_prod AND productos_stk.vendido = 0 INNER JOIN"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                          (SELECT     id, fecha"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
@@ -424,7 +424,7 @@ Namespace ReportesDataSetTableAdapters
                 "                                                         FROM          movimientos"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "                                                         WHERE      (m.id = id))) AND (estado <> 'TRANSLADO')) movs ON productos_stk.id = movs.id"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
                 "GROUP BY productos.id_prod"&Global.Microsoft.VisualBasic.ChrW(13)&Global.Microsoft.VisualBasic.ChrW(10)& _ 
-                "HAVING      (DATEDIFF(NOW(), movs.fecha) / 12 > ?meses)"
+                "HAVING      (DATEDIFF(NOW(), movs.fecha) / 30 > ?meses)"
             Me._commandCollection(1).CommandType = Global.System.Data.CommandType.Text
             Dim param As Global.MySql.Data.MySqlClient.MySqlParameter = New Global.MySql.Data.MySqlClient.MySqlParameter()
             param.ParameterName = "?meses"
